@@ -1,0 +1,4 @@
+Partial Class Formmini
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,5 @@
+Partial Class Formmini
+    Inherits System.Windows.Forms.Form
+
+
+End Class
