@@ -392,7 +392,7 @@ Partial Class FormAdd
         '
         Me.紧急CheckBox.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.紧急CheckBox.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.紧急CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.WorklogBindingSource, "紧急", True))
+        Me.紧急CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.WorklogBindingSource, "紧急", True))
         Me.紧急CheckBox.Location = New System.Drawing.Point(395, 48)
         Me.紧急CheckBox.Name = "紧急CheckBox"
         Me.紧急CheckBox.Size = New System.Drawing.Size(48, 24)

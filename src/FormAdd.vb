@@ -2,7 +2,7 @@ Public Class FormAdd
     Public Sub JiaNeirong()
         ' The new row is added first, so Count already includes it. For example, 10 rows plus the
         ' new one gives 编号 11.
-        WorklogBindingSource.AddNew()
+        WorklogBindingSource.Position = WorklogBindingSource.IndexOf(WorklogBindingSource.AddNew())
         Dim str1 As String = ""
         ' With Monday as the first day, Weekday returns 1 to 7. Subtracting 1 maps Monday to 0.
         Select Case Weekday(Now, FirstDayOfWeek.Monday) - 1
@@ -163,6 +163,7 @@ Public Class FormAdd
             ' Validate pushes control values into the row, EndEdit commits them, and Update writes
             ' them to the database. This order is needed so the last edit is included.
             Me.Validate()
+            For Each b As Binding In WorklogBindingSource.CurrencyManager.Bindings : b.WriteValue() : Next
             WorklogBindingSource.EndEdit()
             WorklogTableAdapter.Update(WorkLogDataSet.worklog)
             Me.Text = "数据已保存！"
@@ -414,6 +415,17 @@ Public Class FormAdd
 
     Private Sub RightMenu_save_Click(ByVal sender As Object, ByVal e As EventArgs) Handles RightMenu_save.Click
         WorklogBindingNavigatorSaveItem_Click(Nothing, Nothing)
+    End Sub
+
+    Private Sub TextBoxNR_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBoxNR.KeyDown
+        ' Mono hands the shortcut keys of the text box's right-click menu (Ctrl+S and the rest) on
+        ' as key presses; .NET runs the menu item before KeyDown, so this runs under Mono only.
+        For Each item As ToolStripMenuItem In RightRichtextbox.Items.OfType(Of ToolStripMenuItem)()
+            If item.ShortcutKeys = e.KeyData Then
+                item.PerformClick()
+                e.Handled = True
+            End If
+        Next
     End Sub
 
     Private Sub CheckBoxTiXing_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)

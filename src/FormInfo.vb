@@ -24,6 +24,13 @@ Public Class FormInfo
 		End If
 	End Sub
     
+    ''' <summary>
+    ''' Keeps the grabbed point: a press at (20,10) in the form gives MouseOff (-20,-10).
+    ''' </summary>
+    Private Sub FormInfo_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        MouseOff = New Point(-e.X, -e.Y)
+    End Sub
+
     Private Sub FormInfo_Move(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Move
 
     End Sub

@@ -213,7 +213,7 @@ Partial Class Formmini
         DataGridViewCellStyle2.WrapMode = System.Windows.Forms.DataGridViewTriState.[False]
         Me.DGNeiRong.DefaultCellStyle = DataGridViewCellStyle2
         Me.DGNeiRong.HeaderText = "工作内容"
-        Me.DGNeiRong.Name = "DGNeiRong"
+        Me.DGNeiRong.Name = "dgneirong"
         Me.DGNeiRong.Width = 183
         '
         'DgTixing

@@ -1,0 +1,115 @@
+Imports System.Data.OleDb
+
+Namespace WorkLogDataSetTableAdapters
+
+    ''' <summary>
+    ''' What the four table adapters share: a Jet connection from My.Settings.WorkLogConnectionString1,
+    ''' a fill from a query and an update through a command builder on the table's own SELECT.
+    ''' </summary>
+    Public MustInherit Class TableAdapterBase
+        Inherits System.ComponentModel.Component
+
+        Public Property ClearBeforeFill As Boolean = True
+        Private ReadOnly TableName As String
+
+        Protected Sub New(ByVal tableName As String)
+            Me.TableName = tableName
+        End Sub
+
+        Protected Function FillWith(ByVal table As DataTable, ByVal sql As String, ByVal ParamArray values() As Object) As Integer
+            Dim command As New OleDbCommand(sql, New OleDbConnection(My.Settings.WorkLogConnectionString1))
+            For Each value As Object In values
+                command.Parameters.AddWithValue("?", value)
+            Next
+            If ClearBeforeFill Then table.Clear()
+            Return New OleDbDataAdapter(command).Fill(table)
+        End Function
+
+        Protected Function UpdateTable(ByVal table As DataTable) As Integer
+            Dim connection As New OleDbConnection(My.Settings.WorkLogConnectionString1)
+            Dim adapter As New OleDbDataAdapter(New OleDbCommand("SELECT * FROM " & TableName, connection))
+            Dim builder As New OleDbCommandBuilder(adapter)
+            Return adapter.Update(table)
+        End Function
+    End Class
+
+    Public Class worklogTableAdapter
+        Inherits TableAdapterBase
+
+        ' Named columns: on an old table without 紧急, 备注2 and 备注3 these queries fail, and
+        ' Formmini.GengXin upgrades the table.
+        Private Const SelectColumns As String = "SELECT 工作内容, 编号, 时间, 完成状态, 备注, 紧急, 备注2, 备注3 FROM worklog"
+
+        Public Sub New()
+            MyBase.New("worklog")
+        End Sub
+
+        Public Function Fill(ByVal dataTable As WorkLogDataSet.worklogDataTable) As Integer
+            Return FillWith(dataTable, "SELECT * FROM worklog ORDER BY 编号")
+        End Function
+
+        Public Function FillByNnFinished(ByVal dataTable As WorkLogDataSet.worklogDataTable) As Integer
+            Return FillWith(dataTable, SelectColumns & " WHERE 完成状态 = '否' ORDER BY 编号")
+        End Function
+
+        Public Function FillByCont(ByVal dataTable As WorkLogDataSet.worklogDataTable, ByVal 工作内容 As String) As Integer
+            Return FillWith(dataTable, SelectColumns & " WHERE 工作内容 LIKE ? ORDER BY 编号", 工作内容)
+        End Function
+
+        Public Function Update(ByVal dataTable As WorkLogDataSet.worklogDataTable) As Integer
+            Return UpdateTable(dataTable)
+        End Function
+
+        Public Function Update(ByVal dataSet As WorkLogDataSet) As Integer
+            Return UpdateTable(dataSet.worklog)
+        End Function
+    End Class
+
+    Public Class RiTableAdapter
+        Inherits TableAdapterBase
+
+        Public Sub New()
+            MyBase.New("Ri")
+        End Sub
+
+        Public Function Fill(ByVal dataTable As WorkLogDataSet.RiDataTable) As Integer
+            Return FillWith(dataTable, "SELECT NeiRong, xuhao FROM Ri ORDER BY xuhao")
+        End Function
+
+        Public Function Update(ByVal dataTable As WorkLogDataSet.RiDataTable) As Integer
+            Return UpdateTable(dataTable)
+        End Function
+    End Class
+
+    Public Class xingqiTableAdapter
+        Inherits TableAdapterBase
+
+        Public Sub New()
+            MyBase.New("xingqi")
+        End Sub
+
+        Public Function Fill(ByVal dataTable As WorkLogDataSet.xingqiDataTable) As Integer
+            Return FillWith(dataTable, "SELECT XingQi, NeiRong, xuhao FROM xingqi ORDER BY xuhao")
+        End Function
+
+        Public Function Update(ByVal dataTable As WorkLogDataSet.xingqiDataTable) As Integer
+            Return UpdateTable(dataTable)
+        End Function
+    End Class
+
+    Public Class yueTableAdapter
+        Inherits TableAdapterBase
+
+        Public Sub New()
+            MyBase.New("yue")
+        End Sub
+
+        Public Function Fill(ByVal dataTable As WorkLogDataSet.yueDataTable) As Integer
+            Return FillWith(dataTable, "SELECT Ri, NeiRong, xuhao FROM yue ORDER BY xuhao")
+        End Function
+
+        Public Function Update(ByVal dataTable As WorkLogDataSet.yueDataTable) As Integer
+            Return UpdateTable(dataTable)
+        End Function
+    End Class
+End Namespace

@@ -1,0 +1,149 @@
+Imports System.Threading
+Imports Mono.Data.Sqlite
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Runs the program's own forms on one UI thread, as the program does, in the program's folder
+''' (this output folder), and answers the modal message and input boxes the code opens.
+''' </summary>
+Friend Module Harness
+    Public ReadOnly Folder As String = Application.StartupPath
+    ''' <summary>Text of every box answered, in order.</summary>
+    Public ReadOnly Messages As New List(Of String)
+    ''' <summary>Replies for the next boxes: a button caption (OK, Cancel, Yes, No) or an input box's text.</summary>
+    Private ReadOnly Replies As New Queue(Of String)
+    Private UiForm As Form
+
+    Public ReadOnly Property Forms As 桌面备忘录.My.MyProject.MyForms
+        Get
+            Return 桌面备忘录.My.MyProject.Forms
+        End Get
+    End Property
+
+    Public ReadOnly Property Settings As 桌面备忘录.My.MySettings
+        Get
+            Return 桌面备忘录.My.MySettings.Default
+        End Get
+    End Property
+
+    Private Sub StartUi()
+        Dim ready As New ManualResetEvent(False)
+        Dim thread As New Thread(Sub()
+                                     UiForm = New Form
+                                     Dim handle As IntPtr = UiForm.Handle
+                                     Dim poll As New Windows.Forms.Timer With {.Interval = 50}
+                                     AddHandler poll.Tick, AddressOf AnswerBoxes
+                                     poll.Start()
+                                     ready.Set()
+                                     Application.Run()
+                                 End Sub)
+        thread.IsBackground = True
+        thread.SetApartmentState(ApartmentState.STA)
+        thread.Start()
+        ready.WaitOne()
+    End Sub
+
+    ''' <summary>Runs the action on the UI thread and rethrows what it throws.</summary>
+    Public Sub Ui(ByVal action As Action)
+        If UiForm Is Nothing Then StartUi()
+        Dim failure As Exception = Nothing
+        UiForm.Invoke(New MethodInvoker(Sub()
+                                            Try
+                                                action()
+                                            Catch ex As Exception
+                                                failure = ex
+                                            End Try
+                                        End Sub))
+        If failure IsNot Nothing Then Throw New Exception(failure.ToString(), failure)
+    End Sub
+
+    Public Sub Reply(ByVal ParamArray answers() As String)
+        SyncLock Replies
+            For Each answer As String In answers
+                Replies.Enqueue(answer)
+            Next
+        End SyncLock
+    End Sub
+
+    Private Sub AnswerBoxes(ByVal sender As Object, ByVal e As EventArgs)
+        For Each box As Form In Application.OpenForms.Cast(Of Form).ToList()
+            Dim buttons = box.Controls.OfType(Of Button)().ToList()
+            Dim input = box.Controls.OfType(Of TextBox)().FirstOrDefault()
+            Dim isMessage As Boolean = box.GetType().Name = "MessageBoxForm"
+            If Not isMessage AndAlso Not (box.GetType() Is GetType(Form) AndAlso input IsNot Nothing) Then Continue For
+            Dim answer As String = Nothing
+            SyncLock Replies
+                If Replies.Count > 0 Then answer = Replies.Dequeue()
+            End SyncLock
+            If isMessage Then
+                Messages.Add(CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)))
+                Dim button = If(buttons.FirstOrDefault(Function(b) b.Text = answer), buttons.First())
+                button.PerformClick()
+            Else
+                Messages.Add(box.Controls.OfType(Of Label)().First().Text)
+                If answer = "Cancel" Then
+                    buttons.First(Function(b) b.Text = "Cancel").PerformClick()
+                Else
+                    If answer IsNot Nothing Then input.Text = answer
+                    buttons.First(Function(b) b.Text = "OK").PerformClick()
+                End If
+            End If
+        Next
+    End Sub
+
+    ''' <summary>Lets the UI thread handle its messages and timers for a while.</summary>
+    Public Sub Pump(ByVal milliseconds As Integer)
+        Dim until As Date = Now.AddMilliseconds(milliseconds)
+        Do While Now < until
+            Ui(Sub() Application.DoEvents())
+            Thread.Sleep(20)
+        Loop
+    End Sub
+
+    ''' <summary>
+    ''' A first start: no forms, a new worklog.mdb from the program's schema, no files under set\,
+    ''' no auto-add marks, settings at their defaults with the first-run note already given.
+    ''' </summary>
+    Public Sub FreshProgram(Optional ByVal firstRun As Boolean = False)
+        Ui(Sub()
+               Dim forms = Harness.Forms
+               For Each p In forms.GetType().GetProperties()
+                   If GetType(Form).IsAssignableFrom(p.PropertyType) Then p.SetValue(forms, Nothing, Nothing)
+               Next
+               桌面备忘录.Module1.Selected = 0
+               桌面备忘录.Module1.GongZuoShijian = 0
+           End Sub)
+        SyncLock Replies
+            Replies.Clear()
+        End SyncLock
+        Messages.Clear()
+        For Each name As String In New String() {"set", "worklog.mdb", "autoadd.txt", "RiAdd", "XingqiAdd", "YueAdd", "riadd", "xingqiadd", "yueadd", "autosave.ccj"}
+            Dim path As String = IO.Path.Combine(Folder, name)
+            If IO.Directory.Exists(path) Then IO.Directory.Delete(path, True)
+            If IO.File.Exists(path) Then IO.File.Delete(path)
+        Next
+        Sql(IO.File.ReadAllText(IO.Path.Combine(Folder, "worklog.sql")))
+        Settings.Reset()
+        If Not firstRun Then
+            Settings.First = False
+            Settings.PathAutoSave = IO.Path.Combine(Folder, "autosave.ccj")
+        End If
+    End Sub
+
+    ''' <summary>Runs SQL on worklog.mdb beside the program and returns what it selects.</summary>
+    Public Function Sql(ByVal text As String) As DataTable
+        Dim table As New DataTable
+        Using connection As New SqliteConnection("Data Source=" & IO.Path.Combine(Folder, "worklog.mdb"))
+            connection.Open()
+            Using command As New SqliteCommand(text, connection)
+                table.Load(command.ExecuteReader())
+            End Using
+        End Using
+        Return table
+    End Function
+
+    Public Sub AddMemo(ByVal number As Integer, ByVal content As String, ByVal finished As String)
+        Sql("INSERT INTO worklog (工作内容, 编号, 时间, 完成状态, 备注, 紧急) VALUES ('" & content & "', " & number & ", '2026-01-0" & number & " 10:00:00', '" & finished & "', '', 0)")
+    End Sub
+End Module
