@@ -55,7 +55,7 @@ Public Class FormAdd
             ComboBoxType.Items.Add(My.Settings.MyType.Item(i))
         Next
     End Sub
-    Public DelHao As Integer = 0
+    Public DelHao As Integer = -1
     Public FromeAdd As Boolean
     Private Sub FormAdd_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Dim msg As String
@@ -137,15 +137,14 @@ Public Class FormAdd
         Debug.Print(Len(Lastdate.Text))
 
         Dim j As Integer
-        ' DelHao is the 0-based position of the deleted row, and 0 means there is nothing to
+        ' DelHao is the 0-based position of the deleted row, and -1 means there is nothing to
         ' renumber. It is skipped when the deleted row was the last one. Example: delete position
         ' 2 of 5, and the remaining rows at positions 2 and 3 get 编号 3 and 4.
-        If DelHao <> 0 And DelHao <> WorklogBindingSource.Count Then
+        If DelHao <> -1 And DelHao <> WorklogBindingSource.Count Then
             FormJinDu.Show()
             FormJinDu.Text = "更新序号中，请稍候……"
-            ' The minimum is one below the first j, so every value set in the loop is within
-            ' range.
-            FormJinDu.ProgressBarToExcel.Minimum = DelHao - 1
+            ' The minimum is the first j, so every value set in the loop is within range.
+            FormJinDu.ProgressBarToExcel.Minimum = DelHao
             FormJinDu.ProgressBarToExcel.Maximum = WorklogBindingSource.Count - 1
             For j = DelHao To WorklogBindingSource.Count - 1
                 FormJinDu.ProgressBarToExcel.Value = j
@@ -153,9 +152,10 @@ Public Class FormAdd
                 ' previously current one.
                 WorklogBindingSource.Position = j
                 编号TextBox.Text = j + 1
+                编号TextBox.DataBindings("Text").WriteValue()
             Next
             FormJinDu.Close()
-            DelHao = 0
+            DelHao = -1
         End If
         Try
             ' Content is reset before saving, so FormClosing treats the saved text as unchanged.

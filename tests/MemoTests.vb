@@ -34,9 +34,176 @@ Public Class MemoTests
         Dim row = Sql("SELECT * FROM worklog WHERE 编号 = 3").Rows(0)
         Assert.EndsWith("买牛奶", row("工作内容"))
         Assert.Equal("否", row("完成状态"))
+        Assert.Equal("否", row("备注3"))
         Assert.NotEqual("", row("时间"))
         Assert.Equal(2, Sql("SELECT * FROM worklog WHERE 完成状态 = '否'").Rows.Count)
         Ui(Sub() Assert.Contains(Forms.Formmini.WorklogDG.Rows.Cast(Of DataGridViewRow), Function(r) CStr(r.Cells("dgneirong").Value).EndsWith("买牛奶")))
         Assert.True(IO.File.Exists(Settings.PathAutoSave))
+    End Sub
+    ''' <summary>Three unfinished memos, numbered 1 to 3, and the main window started on them.</summary>
+    Private Sub StartWithThreeMemos()
+        FreshProgram()
+        AddMemo(1, "一", "否")
+        AddMemo(2, "二", "否")
+        AddMemo(3, "三", "否")
+        Ui(Sub() Forms.Formmini.Show())
+    End Sub
+
+    Private Sub SelectMainRow(ByVal index As Integer)
+        Dim grid = Forms.Formmini.WorklogDG
+        grid.CurrentCell = grid.Rows(index).Cells("dgneirong")
+    End Sub
+
+    Private Function Column(ByVal text As String) As List(Of String)
+        Return Sql(text).Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))).ToList()
+    End Function
+
+    <Fact>
+    Public Sub J3_EditButtonOpensTheSelectedMemoAndDeleteThenSaveRenumbers()
+        StartWithThreeMemos()
+        Ui(Sub()
+               SelectMainRow(1)
+               Forms.Formmini.ButtonEdit.PerformClick()
+               Dim add = Forms.FormAdd
+               Assert.Equal("二", add.TextBoxNR.Text)
+               add.TextBoxNR.Text = "二改"
+               add.WorklogBindingNavigatorSaveItem.PerformClick()
+           End Sub)
+        Assert.Equal({"一", "二改", "三"}, Column("SELECT 工作内容 FROM worklog ORDER BY 编号"))
+        Ui(Sub()
+               Dim add = Forms.FormAdd
+               add.WorklogBindingSource.Position = 0
+               add.BindingNavigatorDeleteItem.PerformClick()
+               add.WorklogBindingNavigatorSaveItem.PerformClick()
+           End Sub)
+        Assert.Equal({"二改:1", "三:2"}, Column("SELECT 工作内容 || ':' || 编号 FROM worklog ORDER BY 编号"))
+    End Sub
+
+    <Fact>
+    Public Sub J3_SearchFindsByContentAndClosingWithUnsavedTextAsks()
+        StartWithThreeMemos()
+        Ui(Sub()
+               Forms.Formmini.ButtonAdd.PerformClick()
+               Dim add = Forms.FormAdd
+               add.TextBoxFind.Text = "三"
+               add.ToolStripButtonFind.PerformClick()
+               Assert.Equal(1, add.WorklogBindingSource.Count)
+               Assert.Equal("三", add.TextBoxNR.Text)
+               add.TextBoxNR.Text = "未保存"
+               Reply("No")
+               add.Close()
+               Assert.True(add.Visible)
+           End Sub)
+        Assert.Contains(Messages, Function(m) m.StartsWith("即将关闭已打开的修改窗口"))
+    End Sub
+
+    <Fact>
+    Public Sub J4_FinishedStateStampsTheTimeAndTheDeadlineFillsTheNote()
+        StartWithThreeMemos()
+        Ui(Sub()
+               SelectMainRow(0)
+               Forms.Formmini.ButtonEdit.PerformClick()
+               Dim add = Forms.FormAdd
+               add.ComboBoxTixing.SelectedIndex = 1
+               add.DateTimePicker1.Value = New Date(2027, 3, 4)
+               add.Combox_Shi.Text = "08"
+               add.Combox_fen.Text = "09"
+               add.Combox_miao.Text = "10"
+               add.完成状态ComboBox.SelectedIndex = 1
+               Assert.Contains("完成时间", add.备注TextBox.Text)
+               add.WorklogBindingNavigatorSaveItem.PerformClick()
+           End Sub)
+        Dim row = Sql("SELECT * FROM worklog WHERE 编号 = 1").Rows(0)
+        Assert.Equal("是", row("完成状态"))
+        Assert.Contains("完成时间", CStr(row("备注")))
+        Assert.Equal("是", row("备注3"))
+        Assert.Equal(New Date(2027, 3, 4, 8, 9, 10), CDate(row("备注2")))
+        Assert.Contains(Messages, Function(m) m.StartsWith("要定时提醒请设置好"))
+    End Sub
+
+    <Fact>
+    Public Sub J5_FinishFromTheListMenuStoresTheStateAndDropsTheMemoFromTheList()
+        StartWithThreeMemos()
+        Ui(Sub()
+               SelectMainRow(1)
+               Reply("No")
+               Forms.Formmini.RightDJ_Finish.PerformClick()
+               Assert.Equal(3, Forms.Formmini.WorklogDG.Rows.Count)
+               Reply("Yes")
+               Forms.Formmini.RightDJ_Finish.PerformClick()
+               Assert.Equal(2, Forms.Formmini.WorklogDG.Rows.Count)
+           End Sub)
+        Dim row = Sql("SELECT * FROM worklog WHERE 编号 = 2").Rows(0)
+        Assert.Equal("是", row("完成状态"))
+        Assert.StartsWith("完成时间:", CStr(row("备注")))
+        Assert.True(IO.File.Exists(Settings.PathAutoSave))
+    End Sub
+
+    <Fact>
+    Public Sub J6_UrgentIsSavedAndShownGreenYellow()
+        StartWithThreeMemos()
+        Ui(Sub()
+               SelectMainRow(2)
+               Forms.Formmini.RightDGJinji.PerformClick()
+               Assert.Equal(Color.GreenYellow, Forms.Formmini.WorklogDG.Rows(2).DefaultCellStyle.BackColor)
+           End Sub)
+        Assert.Equal({"False", "False", "True"}, Column("SELECT 紧急 FROM worklog ORDER BY 编号"))
+        Ui(Sub()
+               SelectMainRow(2)
+               Forms.Formmini.RightDGBuJinji.PerformClick()
+           End Sub)
+        Assert.Equal({"False", "False", "False"}, Column("SELECT 紧急 FROM worklog ORDER BY 编号"))
+    End Sub
+
+    <Fact>
+    Public Sub J7_FullDisplayIsSavedAndTheListMenuSaveMakesTheBackup()
+        StartWithThreeMemos()
+        Ui(Sub()
+               Forms.Formmini.RightAll.PerformClick()
+               Assert.Equal(DataGridViewTriState.True, Forms.Formmini.WorklogDG.Columns("dgneirong").DefaultCellStyle.WrapMode)
+               Assert.True(Settings.DuoHang)
+               Forms.Formmini.RightDanHang.PerformClick()
+               Assert.False(Settings.DuoHang)
+               Forms.Formmini.RightDG_save.PerformClick()
+           End Sub)
+        Assert.True(IO.File.Exists(Settings.PathAutoSave))
+    End Sub
+
+    <Fact>
+    Public Sub J8_BrowseListsEveryMemoDescendingAndDeleteThenSaveRenumbers()
+        StartWithThreeMemos()
+        Sql("UPDATE worklog SET 完成状态 = '是' WHERE 编号 = 3")
+        Ui(Sub()
+               Forms.Formmini.ButtonBrowse.PerformClick()
+               Dim seek = Forms.FormSeek
+               Dim grid = seek.WorklogDataGridView
+               Assert.Equal({"3", "2", "1"}, grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(0).Value)))
+               seek.WorklogBindingSource.Position = 1
+               seek.Del.PerformClick()
+               Reply("OK")
+               seek.WorklogBindingNavigatorSaveItem.PerformClick()
+           End Sub)
+        Assert.Equal({"一:1", "三:2"}, Column("SELECT 工作内容 || ':' || 编号 FROM worklog ORDER BY 编号"))
+        Assert.Contains("保存成功！", Messages)
+        Assert.True(IO.File.Exists(Settings.PathAutoSave))
+    End Sub
+
+    <Fact>
+    Public Sub J9_ContentWindowShowsTheMemoAndSavesItsText()
+        StartWithThreeMemos()
+        Ui(Sub()
+               Forms.Formmini.ButtonBrowse.PerformClick()
+               Dim seek = Forms.FormSeek
+               seek.WorklogDataGridView.CurrentCell = seek.WorklogDataGridView.Rows(0).Cells(1)
+               seek.Current.PerformClick()
+               Dim content = Forms.FormNeirong
+               Assert.Equal("三", content.RichTextBox1.Text)
+               content.RichTextBox1.Text = "三的全文"
+               content.ButtonSave.PerformClick()
+               Assert.Equal("数据已保存！", content.Text)
+               content.Close()
+               Assert.True(seek.Visible)
+           End Sub)
+        Assert.Equal({"三的全文"}, Column("SELECT 工作内容 FROM worklog WHERE 编号 = 3"))
     End Sub
 End Class
