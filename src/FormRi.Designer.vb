@@ -174,6 +174,7 @@ Partial Class FormRi
         Me.RiDataGridView.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
                     Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.RiDataGridView.AllowUserToAddRows = False
         Me.RiDataGridView.AutoGenerateColumns = False
         Me.RiDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.xuhao, Me.DataGridViewTextBoxColumn1})
         Me.RiDataGridView.DataSource = Me.RiBindingSource

@@ -70,6 +70,8 @@ Public Class FormRi
 
     Private Sub BindingNavigatorAddNewItem_Click(sender As System.Object, e As System.EventArgs) Handles BindingNavigatorAddNewItem.Click
         On Error Resume Next
-
+        ' The navigator adds the row after this handler. Mono's BindingSource.AddNew leaves Position
+        ' on the old row, so save would not commit the new one; .NET is already there.
+        BeginInvoke(New MethodInvoker(Sub() RiBindingSource.Position = RiBindingSource.Count - 1))
     End Sub
 End Class

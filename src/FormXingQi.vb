@@ -68,6 +68,9 @@ Public Class FormXingQi
 
         LabelTiShi.Visible = True
         ButtonAdd.Enabled = False
+        ' The inputs hold the new entry until Save, so they must not write into or be reloaded
+        ' from the current row meanwhile.
+        XingqiBindingSource.SuspendBinding()
         unLock() '解锁进行编辑
         Added = True
 
@@ -97,6 +100,7 @@ Public Class FormXingQi
             For i As Integer = 0 To XingqiBindingSource.Count - 1
                 XingqiBindingSource.Position = i
                 TextBoxXuhao.Text = i + 1
+                TextBoxXuhao.DataBindings("Text").WriteValue()
                 Me.XingqiBindingSource.EndEdit()
                 Me.XingqiTableAdapter.Update(Me.WorkLogDataSet.xingqi)
                 Me.XingqiTableAdapter.Fill(Me.WorkLogDataSet.xingqi)
@@ -135,12 +139,14 @@ Public Class FormXingQi
             ButtonAdd.Enabled = True
             Lock()
             Added = False
+            XingqiBindingSource.ResumeBinding()
 
 
         Else
             Try
 
                 Me.Validate()
+                For Each b As Binding In XingqiBindingSource.CurrencyManager.Bindings : b.WriteValue() : Next
                 Me.XingqiBindingSource.EndEdit()
                 Me.XingqiTableAdapter.Update(Me.WorkLogDataSet.xingqi)
                 My.Settings.Save()

@@ -179,6 +179,7 @@ Partial Class FormYue
         '
         Me.YueDataGridView.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or (System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right)), System.Windows.Forms.AnchorStyles)
+        Me.YueDataGridView.AllowUserToAddRows = False
         Me.YueDataGridView.AutoGenerateColumns = False
         Me.YueDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.xuhao, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3})
         Me.YueDataGridView.DataSource = Me.YueBindingSource

@@ -16,6 +16,12 @@ Public Class FormYue
         Me.Icon = My.Resources.MianOK
     End Sub
 
+    Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorAddNewItem.Click
+        ' The navigator adds the row after this handler. Mono's BindingSource.AddNew leaves Position
+        ' on the old row, so save would not commit the new one; .NET is already there.
+        BeginInvoke(New MethodInvoker(Sub() YueBindingSource.Position = YueBindingSource.Count - 1))
+    End Sub
+
     Private Sub YueBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles YueBindingNavigatorSaveItem.Click
 
         Try

@@ -354,7 +354,7 @@ Partial Public Class Formmini
 
         SaveFileDialog.Filter = "Excel文件（*.xls）|*.xls"
         SaveFileDialog.Title = "请选择路径并输入要导出的文件名"
-        SaveFileDialog.FileName = "工作日志" & Now.Date
+        SaveFileDialog.FileName = "工作日志" & Format(Now, "yyyy-M-d")
         If SaveFileDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Dim Path As String = SaveFileDialog.FileName
             ' A ] in Path would end the bracketed Excel connect string inside the SQL text, so

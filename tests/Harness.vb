@@ -13,6 +13,7 @@ Friend Module Harness
     Public ReadOnly Messages As New List(Of String)
     ''' <summary>Replies for the next boxes: a button caption (OK, Cancel, Yes, No) or an input box's text.</summary>
     Private ReadOnly Replies As New Queue(Of String)
+    Private ReadOnly Answered As New HashSet(Of Form)
     Private UiForm As Form
 
     Public ReadOnly Property Forms As 桌面备忘录.My.MyProject.MyForms
@@ -67,29 +68,46 @@ Friend Module Harness
     End Sub
 
     Private Sub AnswerBoxes(ByVal sender As Object, ByVal e As EventArgs)
+        ' A dialog component shows the same form again next time.
+        Answered.RemoveWhere(Function(f) f.IsDisposed OrElse Not f.Visible)
         For Each box As Form In Application.OpenForms.Cast(Of Form).ToList()
             Dim buttons = box.Controls.OfType(Of Button)().ToList()
             Dim input = box.Controls.OfType(Of TextBox)().FirstOrDefault()
             Dim isMessage As Boolean = box.GetType().Name = "MessageBoxForm"
-            If Not isMessage AndAlso Not (box.GetType() Is GetType(Form) AndAlso input IsNot Nothing) Then Continue For
+            Dim isFileDialog As Boolean = box.GetType().Name = "DialogForm"
+            If Not isMessage AndAlso Not isFileDialog AndAlso Not (box.GetType() Is GetType(Form) AndAlso input IsNot Nothing) Then Continue For
+            If Not Answered.Add(box) Then Continue For
             Dim answer As String = Nothing
             SyncLock Replies
                 If Replies.Count > 0 Then answer = Replies.Dequeue()
             End SyncLock
-            If isMessage Then
+            If isFileDialog Then
+                ' A reply with a path is typed as the file name and confirmed; any other reply is a button.
+                Messages.Add(box.Text)
+                If answer IsNot Nothing AndAlso answer.Contains("/") Then
+                    box.Controls.OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = answer
+                    Click(buttons.First(Function(b) b.Text = "Save" OrElse b.Text = "Open"))
+                Else
+                    Click(buttons.First(Function(b) b.Text = If(answer, "Cancel")))
+                End If
+            ElseIf isMessage Then
                 Messages.Add(CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)))
-                Dim button = If(buttons.FirstOrDefault(Function(b) b.Text = answer), buttons.First())
-                button.PerformClick()
+                Click(If(buttons.FirstOrDefault(Function(b) b.Text = answer), buttons.First()))
             Else
                 Messages.Add(box.Controls.OfType(Of Label)().First().Text)
                 If answer = "Cancel" Then
-                    buttons.First(Function(b) b.Text = "Cancel").PerformClick()
+                    Click(buttons.First(Function(b) b.Text = "Cancel"))
                 Else
                     If answer IsNot Nothing Then input.Text = answer
-                    buttons.First(Function(b) b.Text = "OK").PerformClick()
+                    Click(buttons.First(Function(b) b.Text = "OK"))
                 End If
             End If
         Next
+    End Sub
+
+    ''' <summary>Clicks after the poll returns, so a box that the click opens is answered too.</summary>
+    Private Sub Click(ByVal button As Button)
+        button.BeginInvoke(New MethodInvoker(AddressOf button.PerformClick))
     End Sub
 
     ''' <summary>Lets the UI thread handle its messages and timers for a while.</summary>
@@ -106,14 +124,7 @@ Friend Module Harness
     ''' no auto-add marks, settings at their defaults with the first-run note already given.
     ''' </summary>
     Public Sub FreshProgram(Optional ByVal firstRun As Boolean = False)
-        Ui(Sub()
-               Dim forms = Harness.Forms
-               For Each p In forms.GetType().GetProperties()
-                   If GetType(Form).IsAssignableFrom(p.PropertyType) Then p.SetValue(forms, Nothing, Nothing)
-               Next
-               桌面备忘录.Module1.Selected = 0
-               桌面备忘录.Module1.GongZuoShijian = 0
-           End Sub)
+        FreshForms()
         SyncLock Replies
             Replies.Clear()
         End SyncLock
@@ -129,6 +140,18 @@ Friend Module Harness
             Settings.First = False
             Settings.PathAutoSave = IO.Path.Combine(Folder, "autosave.ccj")
         End If
+    End Sub
+
+    ''' <summary>Disposes every form, as a new start of the program finds them.</summary>
+    Public Sub FreshForms()
+        Ui(Sub()
+               Dim forms = Harness.Forms
+               For Each p In forms.GetType().GetProperties()
+                   If GetType(Form).IsAssignableFrom(p.PropertyType) Then p.SetValue(forms, Nothing, Nothing)
+               Next
+               桌面备忘录.Module1.Selected = 0
+               桌面备忘录.Module1.GongZuoShijian = 0
+           End Sub)
     End Sub
 
     ''' <summary>Runs SQL on worklog.mdb beside the program and returns what it selects.</summary>
