@@ -43,6 +43,11 @@ Friend Module Harness
         thread.SetApartmentState(ApartmentState.STA)
         thread.Start()
         ready.WaitOne()
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub()
+                                                            FreshForms()
+                                                            UiForm.Invoke(New MethodInvoker(AddressOf Application.ExitThread))
+                                                            thread.Join(5000)
+                                                        End Sub
     End Sub
 
     ''' <summary>Runs the action on the UI thread and rethrows what it throws.</summary>
