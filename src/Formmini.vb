@@ -292,12 +292,14 @@ Partial Public Class Formmini
 
         '居中自动隐藏菜单
 
+        ' The click below moves the window to the place the button names and saves it, so the
+        ' button first names the saved place.
         If My.Settings.FrmCenter = True Then
-            ButtonPosition.Text = "右"
+            ButtonPosition.Text = "中"
 
         ElseIf My.Settings.FrmCenter = False Then
 
-            ButtonPosition.Text = "中"
+            ButtonPosition.Text = "右"
         End If
 
         Call ButtonPosition_Click(Nothing, Nothing)

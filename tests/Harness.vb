@@ -175,3 +175,10 @@ Friend Module Harness
         Sql("INSERT INTO worklog (工作内容, 编号, 时间, 完成状态, 备注, 紧急) VALUES ('" & content & "', " & number & ", '2026-01-0" & number & " 10:00:00', '" & finished & "', '', 0)")
     End Sub
 End Module
+
+Friend Module UserInput
+    ''' <summary>A mouse click on a control without PerformClick (a check box toggles first, as it does for the user).</summary>
+    Public Sub UserClick(ByVal control As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
+    End Sub
+End Module
