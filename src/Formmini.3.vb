@@ -140,7 +140,7 @@ Partial Public Class Formmini
 
     End Sub
 
-    Private Sub RightDg_print_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RightDg_print_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RightDg_print.Click
         Con = ""
         Try
             ' Only the sixth selected cell is read. With fewer than six selected, the index throws
