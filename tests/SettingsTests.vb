@@ -25,6 +25,8 @@ Public Class SettingsTests
         Assert.True(Settings.DuoHang)
         Assert.Equal(30, Settings.MyTishiShijian)
         Assert.Equal("", Settings.PathAutoSave)
+        Settings.Reload()
+        Assert.Contains("工作", Settings.MyType.Cast(Of String))
         Ui(Sub()
                Forms.Formmini.ButtonAdd.PerformClick()
                Assert.Contains("工作", Forms.FormAdd.ComboBoxType.Items.Cast(Of String))

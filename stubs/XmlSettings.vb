@@ -1,0 +1,28 @@
+' Stand-in for one piece of the settings machinery, compiled in off Windows only: Mono's settings
+' write a setting kept as XML, such as the memo types (My.Settings.MyType, a StringCollection), as
+' empty text, so the types were gone at the next start. This provider writes such values itself
+' and hands everything on to Mono's own LocalFileSettingsProvider.
+Imports System.Configuration
+
+Namespace My
+
+    <SettingsProvider("桌面备忘录.My.XmlSettingsProvider, 桌面备忘录")>
+    Partial Friend NotInheritable Class MySettings
+    End Class
+
+    Friend Class XmlSettingsProvider
+        Inherits LocalFileSettingsProvider
+
+        Public Overrides Sub SetPropertyValues(ByVal context As SettingsContext, ByVal values As SettingsPropertyValueCollection)
+            For Each value As SettingsPropertyValue In values
+                If value.Property.SerializeAs = SettingsSerializeAs.Xml AndAlso value.PropertyValue IsNot Nothing Then
+                    Dim text As New IO.StringWriter
+                    Dim serializer As New Xml.Serialization.XmlSerializer(value.Property.PropertyType)
+                    serializer.Serialize(text, value.PropertyValue)
+                    value.SerializedValue = text.ToString()
+                End If
+            Next
+            MyBase.SetPropertyValues(context, values)
+        End Sub
+    End Class
+End Namespace
