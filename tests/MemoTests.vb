@@ -178,6 +178,11 @@ Public Class MemoTests
                Dim seek = Forms.FormSeek
                Dim grid = seek.WorklogDataGridView
                Assert.Equal({"3", "2", "1"}, grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(0).Value)))
+               seek.TextBoxFind.Text = "二"
+               GetType(ToolStripControlHost).GetMethod("OnKeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(seek.TextBoxFind, {New KeyEventArgs(Keys.Enter)})
+               Assert.Equal({"二"}, grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(1).Value)))
+               Assert.False(seek.Del.Enabled)
+               seek.Showall.PerformClick()
                seek.WorklogBindingSource.Position = 1
                seek.Del.PerformClick()
                Reply("OK")
