@@ -96,6 +96,15 @@ Public Class DataTests
         FreshForms()
         Ui(Sub() Forms.Formmini.Show())
         Assert.Equal(3, Sql("SELECT * FROM worklog").Rows.Count)
+        ' The next day, Timer1 notices the new date and adds the daily item again.
+        For Each mark In {"RiAdd", "XingqiAdd", "YueAdd"}
+            IO.File.SetLastWriteTime(IO.Path.Combine(Folder, mark), today.AddDays(-1))
+        Next
+        Ui(Sub()
+               桌面备忘录.Module1.RunDate = today.Date.AddDays(-1)
+               GetType(桌面备忘录.Formmini).GetMethod("Timer1_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Forms.Formmini, {Forms.Formmini.Timer1, EventArgs.Empty})
+           End Sub)
+        Assert.Equal(6, Sql("SELECT * FROM worklog").Rows.Count)
     End Sub
 
     <Fact>

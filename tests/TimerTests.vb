@@ -131,6 +131,13 @@ Public Class TimerTests
                UserClick(main.CheckBoxUp)
                Assert.True(main.TopMost)
                Assert.True(IO.File.Exists(IO.Path.Combine(Folder, "set", "top")))
+               main.ButtonPosition.PerformClick()
+               UserClick(main.CheckBoxHide)
+               Assert.True(IO.File.Exists(IO.Path.Combine(Folder, "set", "hide")))
+               main.Shijian = Settings.MyTishiShijian * 60
+               Tick()
+               Assert.False(main.CheckBoxHide.Checked)
+               main.ButtonPosition.PerformClick()
                main.ButtonShi.PerformClick()
                Assert.False(main.Visible)
                main.CaiDanShow.PerformClick()
