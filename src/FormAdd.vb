@@ -163,6 +163,7 @@ Public Class FormAdd
             ' Validate pushes control values into the row, EndEdit commits them, and Update writes
             ' them to the database. This order is needed so the last edit is included.
             Me.Validate()
+            ' Mono's Validate does not write the bound controls into the row; this does, as .NET's does.
             For Each b As Binding In WorklogBindingSource.CurrencyManager.Bindings : b.WriteValue() : Next
             WorklogBindingSource.EndEdit()
             WorklogTableAdapter.Update(WorkLogDataSet.worklog)

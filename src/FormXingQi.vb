@@ -146,6 +146,7 @@ Public Class FormXingQi
             Try
 
                 Me.Validate()
+                ' Mono's Validate does not write the bound controls into the row; this does, as .NET's does.
                 For Each b As Binding In XingqiBindingSource.CurrencyManager.Bindings : b.WriteValue() : Next
                 Me.XingqiBindingSource.EndEdit()
                 Me.XingqiTableAdapter.Update(Me.WorkLogDataSet.xingqi)
