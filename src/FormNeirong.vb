@@ -60,7 +60,6 @@ Public Class FormNeirong
         Dim Fa As New Font("宋体", 10)
         RichTextBox1.Font = Fa
         RichTextBox1.BackColor = Color.Blue
-        Fa.Dispose()
     End Sub
 
     Private Sub 小四黑体蓝色ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 小四黑体蓝色ToolStripMenuItem.Click
@@ -68,7 +67,6 @@ Public Class FormNeirong
         Dim fa As New Font("宋体", 12, FontStyle.Bold)
         RichTextBox1.Font = fa
         RichTextBox1.BackColor = Color.White
-        fa.Dispose()
     End Sub
 
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
@@ -90,7 +88,6 @@ Public Class FormNeirong
         Fontsizes = Fontsizes + 1
         Dim onts As New Font(Fontname, Fontsizes)
         RichTextBox1.Font = onts
-        onts.Dispose()
     End Sub
 
     Private Sub FontSizeJian_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FontSizeJian.Click
@@ -103,7 +100,6 @@ Public Class FormNeirong
         If Fontsize < 1 Then Exit Sub
         Dim ont As New Font(Fontname, Fontsize)
         RichTextBox1.Font = ont
-        ont.Dispose()
     End Sub
 
     Private Sub ToolStripSplitButton1_ButtonClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripSplitButton1.ButtonClick

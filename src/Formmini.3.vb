@@ -27,7 +27,6 @@ Partial Public Class Formmini
     Private Sub RightDG_Max_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RightDG_Max.Click
         Dim ft As New Font("黑体", 20)
         WorklogDG.Font = ft
-        ft.Dispose()
         Me.WindowState = FormWindowState.Maximized
         ' Rows are refitted after the font and window state change, so their heights match the new
         ' font.
@@ -37,7 +36,6 @@ Partial Public Class Formmini
     Private Sub RightDG_OldFont_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RightDG_OldFont.Click
         Dim ft As New Font("宋体", 9)
         WorklogDG.Font = ft
-        ft.Dispose()
         Me.WindowState = FormWindowState.Normal
         WorklogDG.AutoResizeRows()
     End Sub
