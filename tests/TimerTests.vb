@@ -144,12 +144,16 @@ Public Class TimerTests
                Assert.True(main.Visible)
                Tick()
                Assert.EndsWith("-桌面备忘录", main.RenwuLan.Text)
+               main.BackColor = Color.SeaGreen
+               Reply("OK")
+               main.背景色ToolStripMenuItem.PerformClick()
            End Sub)
         FreshForms()
         Ui(Sub()
                Forms.Formmini.Show()
                Assert.Equal("右", Forms.Formmini.ButtonPosition.Text)
                Assert.True(Forms.Formmini.TopMost)
+               Assert.Equal(Color.SeaGreen.ToArgb(), Forms.Formmini.BackColor.ToArgb())
                Forms.Formmini.Timer1.Enabled = False
            End Sub)
     End Sub
