@@ -4,17 +4,31 @@ Namespace WorkLogDataSetTableAdapters
 
     ''' <summary>
     ''' What the four table adapters share: a Jet connection from My.Settings.WorkLogConnectionString1,
-    ''' a fill from a query and an update through a command builder on the table's own SELECT.
+    ''' a fill of the whole table in key order and an update through a command builder on the table's
+    ''' own SELECT.
     ''' </summary>
     Public MustInherit Class TableAdapterBase
         Inherits System.ComponentModel.Component
 
         Public Property ClearBeforeFill As Boolean = True
         Private ReadOnly TableName As String
+        Private ReadOnly OrderColumn As String
 
-        Protected Sub New(ByVal tableName As String)
+        Protected Sub New(ByVal tableName As String, ByVal orderColumn As String)
             Me.TableName = tableName
+            Me.OrderColumn = orderColumn
         End Sub
+
+        Public Function Fill(ByVal dataTable As DataTable) As Integer
+            Return FillWith(dataTable, "SELECT * FROM " & TableName & " ORDER BY " & OrderColumn)
+        End Function
+
+        Public Function Update(ByVal dataTable As DataTable) As Integer
+            Dim connection As New OleDbConnection(My.Settings.WorkLogConnectionString1)
+            Dim adapter As New OleDbDataAdapter(New OleDbCommand("SELECT * FROM " & TableName, connection))
+            Dim builder As New OleDbCommandBuilder(adapter)
+            Return adapter.Update(dataTable)
+        End Function
 
         Protected Function FillWith(ByVal table As DataTable, ByVal sql As String, ByVal ParamArray values() As Object) As Integer
             Dim command As New OleDbCommand(sql, New OleDbConnection(My.Settings.WorkLogConnectionString1))
@@ -23,13 +37,6 @@ Namespace WorkLogDataSetTableAdapters
             Next
             If ClearBeforeFill Then table.Clear()
             Return New OleDbDataAdapter(command).Fill(table)
-        End Function
-
-        Protected Function UpdateTable(ByVal table As DataTable) As Integer
-            Dim connection As New OleDbConnection(My.Settings.WorkLogConnectionString1)
-            Dim adapter As New OleDbDataAdapter(New OleDbCommand("SELECT * FROM " & TableName, connection))
-            Dim builder As New OleDbCommandBuilder(adapter)
-            Return adapter.Update(table)
         End Function
     End Class
 
@@ -41,12 +48,8 @@ Namespace WorkLogDataSetTableAdapters
         Private Const SelectColumns As String = "SELECT 工作内容, 编号, 时间, 完成状态, 备注, 紧急, 备注2, 备注3 FROM worklog"
 
         Public Sub New()
-            MyBase.New("worklog")
+            MyBase.New("worklog", "编号")
         End Sub
-
-        Public Function Fill(ByVal dataTable As WorkLogDataSet.worklogDataTable) As Integer
-            Return FillWith(dataTable, "SELECT * FROM worklog ORDER BY 编号")
-        End Function
 
         Public Function FillByNnFinished(ByVal dataTable As WorkLogDataSet.worklogDataTable) As Integer
             Return FillWith(dataTable, SelectColumns & " WHERE 完成状态 = '否' ORDER BY 编号")
@@ -56,12 +59,8 @@ Namespace WorkLogDataSetTableAdapters
             Return FillWith(dataTable, SelectColumns & " WHERE 工作内容 LIKE ? ORDER BY 编号", 工作内容)
         End Function
 
-        Public Function Update(ByVal dataTable As WorkLogDataSet.worklogDataTable) As Integer
-            Return UpdateTable(dataTable)
-        End Function
-
-        Public Function Update(ByVal dataSet As WorkLogDataSet) As Integer
-            Return UpdateTable(dataSet.worklog)
+        Public Overloads Function Update(ByVal dataSet As WorkLogDataSet) As Integer
+            Return Update(dataSet.worklog)
         End Function
     End Class
 
@@ -69,47 +68,23 @@ Namespace WorkLogDataSetTableAdapters
         Inherits TableAdapterBase
 
         Public Sub New()
-            MyBase.New("Ri")
+            MyBase.New("Ri", "xuhao")
         End Sub
-
-        Public Function Fill(ByVal dataTable As WorkLogDataSet.RiDataTable) As Integer
-            Return FillWith(dataTable, "SELECT NeiRong, xuhao FROM Ri ORDER BY xuhao")
-        End Function
-
-        Public Function Update(ByVal dataTable As WorkLogDataSet.RiDataTable) As Integer
-            Return UpdateTable(dataTable)
-        End Function
     End Class
 
     Public Class xingqiTableAdapter
         Inherits TableAdapterBase
 
         Public Sub New()
-            MyBase.New("xingqi")
+            MyBase.New("xingqi", "xuhao")
         End Sub
-
-        Public Function Fill(ByVal dataTable As WorkLogDataSet.xingqiDataTable) As Integer
-            Return FillWith(dataTable, "SELECT XingQi, NeiRong, xuhao FROM xingqi ORDER BY xuhao")
-        End Function
-
-        Public Function Update(ByVal dataTable As WorkLogDataSet.xingqiDataTable) As Integer
-            Return UpdateTable(dataTable)
-        End Function
     End Class
 
     Public Class yueTableAdapter
         Inherits TableAdapterBase
 
         Public Sub New()
-            MyBase.New("yue")
+            MyBase.New("yue", "xuhao")
         End Sub
-
-        Public Function Fill(ByVal dataTable As WorkLogDataSet.yueDataTable) As Integer
-            Return FillWith(dataTable, "SELECT Ri, NeiRong, xuhao FROM yue ORDER BY xuhao")
-        End Function
-
-        Public Function Update(ByVal dataTable As WorkLogDataSet.yueDataTable) As Integer
-            Return UpdateTable(dataTable)
-        End Function
     End Class
 End Namespace

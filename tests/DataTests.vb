@@ -102,7 +102,7 @@ Public Class DataTests
         Next
         Ui(Sub()
                桌面备忘录.Module1.RunDate = today.Date.AddDays(-1)
-               GetType(桌面备忘录.Formmini).GetMethod("Timer1_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Forms.Formmini, {Forms.Formmini.Timer1, EventArgs.Empty})
+               Tick()
            End Sub)
         Assert.Equal(6, Sql("SELECT * FROM worklog").Rows.Count)
     End Sub

@@ -177,6 +177,11 @@ Friend Module Harness
 End Module
 
 Friend Module UserInput
+    ''' <summary>One tick of the main window's Timer1, as its Tick event runs it.</summary>
+    Public Sub Tick()
+        GetType(桌面备忘录.Formmini).GetMethod("Timer1_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Forms.Formmini, {Forms.Formmini.Timer1, EventArgs.Empty})
+    End Sub
+
     ''' <summary>A mouse click on a control without PerformClick (a check box toggles first, as it does for the user).</summary>
     Public Sub UserClick(ByVal control As Control)
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {EventArgs.Empty})

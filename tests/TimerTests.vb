@@ -1,11 +1,6 @@
 ''' <summary>J21-J24: the rest timer and its controls, the deadline reminder and the window.</summary>
 Public Class TimerTests
 
-    ''' <summary>One tick of the main window's Timer1, as its Tick event runs it.</summary>
-    Private Sub Tick()
-        GetType(桌面备忘录.Formmini).GetMethod("Timer1_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Forms.Formmini, {Forms.Formmini.Timer1, EventArgs.Empty})
-    End Sub
-
     Private ReadOnly Property WorkMinutesFile As String
         Get
             Return IO.Path.Combine(Folder, "set", "m.ddt")
