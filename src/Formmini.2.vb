@@ -628,6 +628,8 @@ Partial Public Class Formmini
             Me.WorklogDG.ClearSelection()
             Me.WorklogDG.Rows(e.RowIndex).Selected = True
             Me.WorklogDG.CurrentCell = Me.WorklogDG.Rows(e.RowIndex).Cells(e.ColumnIndex)
+            ' Mono's grid selects the clicked cell alone after this handler; .NET keeps the row selected.
+            BeginInvoke(New MethodInvoker(Sub() Me.WorklogDG.Rows(e.RowIndex).Selected = True))
             RightClick = True
         Else
             RightClick = False

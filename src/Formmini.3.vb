@@ -14,6 +14,12 @@ Partial Public Class Formmini
         End If
     End Sub
 
+    Private Sub WorklogDG_FontChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles WorklogDG.FontChanged, WorklogDG.ForeColorChanged
+        ' Mono does not carry the list's new Font and ForeColor into the cell style the designer set; .NET does.
+        WorklogDG.DefaultCellStyle.Font = WorklogDG.Font
+        WorklogDG.DefaultCellStyle.ForeColor = WorklogDG.ForeColor
+    End Sub
+
     Private Sub RightDgColor_Grid_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RightDgColor_Grid.Click
         If ColorDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             WorklogDG.GridColor = ColorDialog1.Color

@@ -10,6 +10,8 @@ Partial Public Class Formmini
         Try
             ' Pending grid edits must be committed before Update, or they are not written.
             Me.Validate()
+            ' Mono's Validate leaves the list's edit open (.NET's ends it); LeaveControl keeps the focus.
+            WorklogDG.EndEdit(DataGridViewDataErrorContexts.LeaveControl)
             Me.WorklogBindingSource.EndEdit()
             Me.WorklogTableAdapter.Update(Me.WorkLogDataSet.worklog)
         Catch ex As Exception

@@ -182,6 +182,13 @@ Friend Module UserInput
         GetType(桌面备忘录.Formmini).GetMethod("Timer1_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Forms.Formmini, {Forms.Formmini.Timer1, EventArgs.Empty})
     End Sub
 
+    ''' <summary>A mouse press on a row's content cell of a grid, through the grid's own mouse handling.</summary>
+    Public Sub MouseDownOnCell(ByVal grid As DataGridView, ByVal row As Integer, ByVal button As MouseButtons)
+        Dim cell As Rectangle = grid.GetCellDisplayRectangle(grid.Columns("dgneirong").Index, row, False)
+        GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New MouseEventArgs(button, 1, cell.X + 5, cell.Y + 5, 0)})
+        Application.DoEvents()
+    End Sub
+
     ''' <summary>A mouse click on a control without PerformClick (a check box toggles first, as it does for the user).</summary>
     Public Sub UserClick(ByVal control As Control)
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {EventArgs.Empty})

@@ -63,8 +63,7 @@ Public Class SettingsTests
         Dim started As Date = Now
         Ui(Sub()
                Forms.Formmini.Show()
-               Dim grid = Forms.Formmini.WorklogDG
-               grid.Rows(0).Selected = True
+               MouseDownOnCell(Forms.Formmini.WorklogDG, 0, MouseButtons.Right)
                Reply("Cancel")
                Forms.Formmini.RightDg_print.PerformClick()
                Reply("12")
