@@ -67,6 +67,8 @@ Public Class FormAdd
         End If
     End Sub
     Private Sub FormAdd_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Mono's tool strip never raises the find box's Click; its MouseUp comes after Mono places the caret.
+        AddHandler TextBoxFind.Control.MouseUp, AddressOf TextBoxFind_Click
         Me.Left = (My.Computer.Screen.Bounds.Width - Me.Width) / 2
         Me.Top = (My.Computer.Screen.Bounds.Height - Me.Height) / 2
         TextBoxNR.ImeMode = Windows.Forms.ImeMode.On
@@ -168,9 +170,8 @@ Public Class FormAdd
             WorklogBindingSource.EndEdit()
             WorklogTableAdapter.Update(WorkLogDataSet.worklog)
             Me.Text = "数据已保存！"
-            ' The row is found by 编号 minus 1. This relies on 编号 equalling position + 1, which the
-            ' renumbering above keeps true.
-            Dim Jingji As Boolean = Me.WorkLogDataSet.Tables("worklog").Rows(Val(编号TextBox.Text) - 1).Item(5)
+            ' The row being saved is the current one; after a search it need not sit at 编号 minus 1.
+            Dim Jingji As Boolean = CType(WorklogBindingSource.Current, DataRowView).Item(5)
             Debug.Print("Form_add.Jingji=" & Jingji)
             AutoSave()
             Formmini.GengXin()
@@ -296,6 +297,7 @@ Public Class FormAdd
         ' months is then split into years and months. For example, 27 months shows as 2岁3个月.
         If d > -8 Then d = 1
         If d < -20 Then d = -1
+        If d >= -20 And d <= -8 Then d = 0
         CallAge = Int((y * 12 + M + d) / 12) & "岁" & (y * 12 + M + d) Mod 12 & "个月"
         TextBoxNR.Text = TextBoxNR.Text & vbCrLf & "今天宝宝" & CallAge
         TextBoxNR.Focus()

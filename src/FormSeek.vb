@@ -51,6 +51,8 @@ Public Class FormSeek
     End Sub
 
     Private Sub FormSeek_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+        ' Mono's tool strip never raises the find box's Click; its MouseUp comes after Mono places the caret.
+        AddHandler TextBoxFind.Control.MouseUp, AddressOf TextBoxFind_Click
 
         Me.WorklogTableAdapter.Fill(Me.WorkLogDataSet.worklog)
 

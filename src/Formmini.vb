@@ -123,7 +123,7 @@ Partial Public Class Formmini
                             ' From here on, errors anywhere in the rest of this procedure are
                             ' ignored, including for later rows.
                             On Error Resume Next
-                            Selected = WorklogDG.CurrentRow.Cells("dgbianhao").Value
+                            Selected = WorklogDG.Rows(i).Cells("dgbianhao").Value
                             ' A row number of 0 is replaced by the binding source's row count
                             ' before the edit form opens.
                             If Selected = 0 Then

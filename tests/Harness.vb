@@ -182,11 +182,29 @@ Friend Module UserInput
         GetType(桌面备忘录.Formmini).GetMethod("Timer1_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Forms.Formmini, {Forms.Formmini.Timer1, EventArgs.Empty})
     End Sub
 
-    ''' <summary>A mouse press on a row's content cell of a grid, through the grid's own mouse handling.</summary>
-    Public Sub MouseDownOnCell(ByVal grid As DataGridView, ByVal row As Integer, ByVal button As MouseButtons)
-        Dim cell As Rectangle = grid.GetCellDisplayRectangle(grid.Columns("dgneirong").Index, row, False)
-        GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New MouseEventArgs(button, 1, cell.X + 5, cell.Y + 5, 0)})
+    ''' <summary>
+    ''' A window message to a control, handled as the window system delivers it: a mouse message
+    ''' (buttons held, at x, y) or a typed character.
+    ''' </summary>
+    Public Sub Send(ByVal control As Control, ByVal windowMessage As Integer, ByVal wParam As Integer, Optional ByVal x As Integer = 5, Optional ByVal y As Integer = 5)
+        Dim m As Message = Message.Create(control.Handle, windowMessage, New IntPtr(wParam), New IntPtr(y << 16 Or x))
+        GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {m})
         Application.DoEvents()
+    End Sub
+
+    ''' <summary>The right button pressed on a row's content cell of a grid.</summary>
+    Public Sub RightPressOnCell(ByVal grid As DataGridView, ByVal row As Integer)
+        Dim cell As Rectangle = grid.GetCellDisplayRectangle(grid.Columns("dgneirong").Index, row, False)
+        Send(grid, &H204, 2, cell.X + 5, cell.Y + 5)
+    End Sub
+
+    ''' <summary>A left click into a tool strip's text box, then the text typed.</summary>
+    Public Sub ClickAndType(ByVal box As ToolStripTextBox, ByVal text As String)
+        Send(box.Control, &H201, 1)
+        Send(box.Control, &H202, 0)
+        For Each character As Char In text
+            Send(box.Control, &H102, AscW(character))
+        Next
     End Sub
 
     ''' <summary>A mouse click on a control without PerformClick (a check box toggles first, as it does for the user).</summary>

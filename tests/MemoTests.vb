@@ -85,16 +85,20 @@ Public Class MemoTests
         Ui(Sub()
                Forms.Formmini.ButtonAdd.PerformClick()
                Dim add = Forms.FormAdd
-               add.TextBoxFind.Text = "三"
+               ClickAndType(add.TextBoxFind, "三")
                add.ToolStripButtonFind.PerformClick()
                Assert.Equal(1, add.WorklogBindingSource.Count)
                Assert.Equal("三", add.TextBoxNR.Text)
+               add.TextBoxNR.Text = "三改"
+               add.WorklogBindingNavigatorSaveItem.PerformClick()
+               Assert.Equal("三改", Forms.Formmini.WorklogDG.Rows(2).Cells("dgneirong").Value)
                add.TextBoxNR.Text = "未保存"
                Reply("No")
                add.Close()
                Assert.True(add.Visible)
            End Sub)
         Assert.Contains(Messages, Function(m) m.StartsWith("即将关闭已打开的修改窗口"))
+        Assert.True(IO.File.Exists(Settings.PathAutoSave))
     End Sub
 
     <Fact>
@@ -141,7 +145,7 @@ Public Class MemoTests
                Forms.Formmini.RightDJ_Finish.PerformClick()
                Assert.Equal(3, Forms.Formmini.WorklogDG.Rows.Count)
                ' Mono starts an edit on a right-click on the current cell.
-               MouseDownOnCell(Forms.Formmini.WorklogDG, 1, MouseButtons.Right)
+               RightPressOnCell(Forms.Formmini.WorklogDG, 1)
                Reply("Yes")
                Forms.Formmini.RightDJ_Finish.PerformClick()
                Assert.Equal({"一", "三"}, Forms.Formmini.WorklogDG.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("dgneirong").Value)))
@@ -158,7 +162,7 @@ Public Class MemoTests
         StartWithThreeMemos()
         Ui(Sub()
                SelectMainRow(2)
-               MouseDownOnCell(Forms.Formmini.WorklogDG, 2, MouseButtons.Right)
+               RightPressOnCell(Forms.Formmini.WorklogDG, 2)
                Forms.Formmini.RightDGJinji.PerformClick()
                Assert.False(Forms.Formmini.WorklogDG.IsCurrentCellInEditMode)
                Assert.Equal(Color.GreenYellow, Forms.Formmini.WorklogDG.Rows(2).DefaultCellStyle.BackColor)
@@ -211,7 +215,7 @@ Public Class MemoTests
                Dim seek = Forms.FormSeek
                Dim grid = seek.WorklogDataGridView
                Assert.Equal({"3", "2", "1"}, grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(0).Value)))
-               seek.TextBoxFind.Text = "二"
+               ClickAndType(seek.TextBoxFind, "二")
                GetType(ToolStripControlHost).GetMethod("OnKeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(seek.TextBoxFind, {New KeyEventArgs(Keys.Enter)})
                Assert.Equal({"二"}, grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(1).Value)))
                Assert.False(seek.Del.Enabled)

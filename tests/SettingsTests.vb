@@ -63,7 +63,7 @@ Public Class SettingsTests
         Dim started As Date = Now
         Ui(Sub()
                Forms.Formmini.Show()
-               MouseDownOnCell(Forms.Formmini.WorklogDG, 0, MouseButtons.Right)
+               RightPressOnCell(Forms.Formmini.WorklogDG, 0)
                Reply("Cancel")
                Forms.Formmini.RightDg_print.PerformClick()
                Reply("12")

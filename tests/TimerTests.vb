@@ -96,9 +96,10 @@ Public Class TimerTests
     <Fact>
     Public Sub J23_DeadlineReminderFiresAtItsSecondAndOpensTheMemo()
         FreshProgram()
-        AddMemo(1, "要提醒的", "否")
+        AddMemo(1, "当前的", "否")
+        AddMemo(2, "要提醒的", "否")
         Dim due As Date = Now.AddSeconds(2)
-        Sql("UPDATE worklog SET 备注3 = '是', 备注2 = '" & due.ToString("yyyy-MM-dd HH:mm:ss") & "'")
+        Sql("UPDATE worklog SET 备注3 = '是', 备注2 = '" & due.ToString("yyyy-MM-dd HH:mm:ss") & "' WHERE 编号 = 2")
         Ui(Sub()
                Forms.Formmini.Show()
                Forms.Formmini.Timer1.Enabled = False
@@ -109,7 +110,7 @@ Public Class TimerTests
             Threading.Thread.Sleep(200)
         Loop
         Assert.Contains(Messages, Function(m) m.StartsWith("请注意！请立即完成以下备忘：" & vbNewLine & "要提醒的"))
-        Ui(Sub() Assert.True(Forms.FormAdd.Visible))
+        Ui(Sub() Assert.Equal("要提醒的", Forms.FormAdd.TextBoxNR.Text))
     End Sub
 
     <Fact>
