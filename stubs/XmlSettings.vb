@@ -1,7 +1,9 @@
 ' Stand-in for one piece of the settings machinery, compiled in off Windows only: Mono's settings
 ' write a setting kept as XML, such as the memo types (My.Settings.MyType, a StringCollection), as
-' empty text, so the types were gone at the next start. This provider writes such values itself
-' and hands everything on to Mono's own LocalFileSettingsProvider.
+' empty text, so the types were gone at the next start; and they write every setting the program
+' never assigned as empty text, so at the next start it read back empty instead of its default
+' (the grey main window). This provider writes such values itself, the unassigned ones as their
+' defaults as .NET keeps them, and hands everything on to Mono's own LocalFileSettingsProvider.
 Imports System.Configuration
 
 Namespace My
@@ -15,10 +17,14 @@ Namespace My
 
         Public Overrides Sub SetPropertyValues(ByVal context As SettingsContext, ByVal values As SettingsPropertyValueCollection)
             For Each value As SettingsPropertyValue In values
-                If value.Property.SerializeAs = SettingsSerializeAs.Xml AndAlso value.PropertyValue IsNot Nothing Then
+                ' Reading the value first makes one neither stored before nor assigned use its default.
+                Dim current As Object = value.PropertyValue
+                If value.UsingDefaultValue Then
+                    value.SerializedValue = value.Property.DefaultValue
+                ElseIf value.Property.SerializeAs = SettingsSerializeAs.Xml AndAlso current IsNot Nothing Then
                     Dim text As New IO.StringWriter
                     Dim serializer As New Xml.Serialization.XmlSerializer(value.Property.PropertyType)
-                    serializer.Serialize(text, value.PropertyValue)
+                    serializer.Serialize(text, current)
                     value.SerializedValue = text.ToString()
                 End If
             Next

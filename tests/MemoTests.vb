@@ -16,6 +16,13 @@ Public Class MemoTests
         Assert.Contains(Messages, Function(m) m.StartsWith("程序将自动在" & Settings.PathAutoSave))
         Assert.EndsWith(".ccj", Settings.PathAutoSave)
         Assert.False(Settings.First)
+        ' The second start reads what the first one saved.
+        FreshForms()
+        Settings.Reload()
+        Ui(Sub()
+               Forms.Formmini.Show()
+               Assert.Equal(Color.DarkOrange, Forms.Formmini.BackColor)
+           End Sub)
     End Sub
 
     <Fact>
