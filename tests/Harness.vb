@@ -134,7 +134,7 @@ Friend Module Harness
             Replies.Clear()
         End SyncLock
         Messages.Clear()
-        For Each name As String In New String() {"set", "worklog.mdb", "autoadd.txt", "RiAdd", "XingqiAdd", "YueAdd", "riadd", "xingqiadd", "yueadd", "autosave.ccj"}
+        For Each name As String In New String() {"set", "worklog.mdb", "autoadd.txt", "RiAdd", "XingqiAdd", "YueAdd", "riadd", "xingqiadd", "yueadd", "autosave.ccj", "desktop.log"}
             Dim path As String = IO.Path.Combine(Folder, name)
             If IO.Directory.Exists(path) Then IO.Directory.Delete(path, True)
             If IO.File.Exists(path) Then IO.File.Delete(path)
@@ -169,6 +169,11 @@ Friend Module Harness
             End Using
         End Using
         Return table
+    End Function
+
+    ''' <summary>What the desktop's stand-in was handed to open, a line each.</summary>
+    Public Function DesktopLog() As String()
+        Return IO.File.ReadAllLines(IO.Path.Combine(Folder, "desktop.log"))
     End Function
 
     Public Sub AddMemo(ByVal number As Integer, ByVal content As String, ByVal finished As String)

@@ -76,8 +76,9 @@ Public Class SettingsTests
             pdf = New IO.DirectoryInfo("/root/PDF").GetFiles("*.pdf").Where(Function(f) f.LastWriteTime >= started.AddSeconds(-1)).FirstOrDefault()
         Loop
         Assert.NotNull(pdf)
-        Dim text = Process.Start(New ProcessStartInfo("pdftotext", """" & pdf.FullName & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True}).StandardOutput.ReadToEnd()
-        Assert.Contains("打印这条备忘", text)
+        Dim text As String = IO.Path.Combine(Folder, "printed.txt")
+        Shell("pdftotext """ & pdf.FullName & """ """ & text & """", AppWinStyle.Hide, True)
+        Assert.Contains("打印这条备忘", IO.File.ReadAllText(text))
     End Sub
 
     <Fact>
@@ -91,6 +92,9 @@ Public Class SettingsTests
            End Sub)
         Assert.Contains(Messages, Function(m) m.StartsWith("没有设置通讯录所在位置"))
         Settings.PathAddress = IO.Path.Combine(Folder, "worklog.sql")
+        Ui(Sub() Forms.Formmini.通讯录ToolStripMenuItem1.PerformClick())
+        Assert.Equal({Settings.PathAddress}, DesktopLog())
+        Settings.PathAddress = IO.Path.Combine(Folder, "missing.txt")
         Ui(Sub() Forms.Formmini.通讯录ToolStripMenuItem1.PerformClick())
         Assert.Contains("请确定您安装了打开该通讯录的程序！", Messages)
     End Sub
@@ -130,19 +134,16 @@ Public Class SettingsTests
                Forms.Formmini.Show()
                Forms.Formmini.ToolStripMenuItem8.PerformClick()
                Assert.True(Forms.FormUpload.Visible)
-           End Sub)
-        Dim failure = Assert.ThrowsAny(Of Exception)(Sub() Ui(Sub()
-                                                                   Dim link = Forms.FormUpload.LinkLabel1
-                                                                   GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
-                                                               End Sub))
-        Assert.Contains("LinkLabel1_LinkClicked", failure.Message)
-        failure = Assert.ThrowsAny(Of Exception)(Sub() Ui(Sub() Forms.Formmini.ToolStripMenuUpdate.PerformClick()))
-        Assert.Contains("Process.Start", failure.Message)
-        Assert.Contains("CheckNew", failure.Message)
-        Ui(Sub()
+               Dim link = Forms.FormUpload.LinkLabel1
+               GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
+               Forms.Formmini.ToolStripMenuUpdate.PerformClick()
                Dim upload = Forms.FormUpload
                upload.ButtonExit.PerformClick()
                Assert.True(upload.IsDisposed)
            End Sub)
+        Dim pages = DesktopLog()
+        Assert.Equal(2, pages.Length)
+        Assert.Contains("/register/", pages(0))
+        Assert.EndsWith("/update.html", pages(1))
     End Sub
 End Class
