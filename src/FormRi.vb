@@ -64,7 +64,8 @@ Public Class FormRi
 
     Private Sub BindingNavigatorDeleteItem_Click(sender As System.Object, e As System.EventArgs) Handles BindingNavigatorDeleteItem.Click
         On Error Resume Next
-
+        ' The navigator deletes after this handler. Mono would commit an open edit into the next row; .NET drops it.
+        RiDataGridView.CancelEdit()
 
     End Sub
 

@@ -22,6 +22,11 @@ Public Class FormYue
         BeginInvoke(New MethodInvoker(Sub() YueBindingSource.Position = YueBindingSource.Count - 1))
     End Sub
 
+    Private Sub BindingNavigatorDeleteItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorDeleteItem.Click
+        ' The navigator deletes after this handler. Mono would commit an open edit into the next row; .NET drops it.
+        YueDataGridView.CancelEdit()
+    End Sub
+
     Private Sub YueBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles YueBindingNavigatorSaveItem.Click
 
         Try

@@ -65,7 +65,7 @@ Module Module1
         Dim riNeirong, weekdayText As String     '每日事项文本
         riNeirong = ""
         Dim today As Date = Now.Date
-        Dim path As String = Application.StartupPath + "\RiAdd"
+        Dim path As String = Application.StartupPath + "\riadd"
         ' The marker file's content is never read. Only its last write date counts, so each kind
         ' of reminder is added at most once per calendar day.
         If My.Computer.FileSystem.FileExists(path) Then     '如果文件存在
@@ -138,7 +138,7 @@ Module Module1
         ' DayOfWeek is 0 for Sunday through 6 for Saturday, so the xingqi column must use the same
         ' numbering.
         xingqi = Now.DayOfWeek    '获取当前星期
-        Dim path As String = Application.StartupPath + "\XingqiAdd"
+        Dim path As String = Application.StartupPath + "\xingqiadd"
         If My.Computer.FileSystem.FileExists(path) Then     '如果文件存在
             If My.Computer.FileSystem.GetFileInfo(path).LastWriteTime.Date = Now.Date Then Exit Sub  '日期一致 
         End If
@@ -207,7 +207,7 @@ Module Module1
         Dim yueNeirong As String     '每月事项文本
         yueNeirong = ""
         yue = Now.Day    '获取当前日期（几号）
-        Dim path As String = Application.StartupPath + "\YueAdd"
+        Dim path As String = Application.StartupPath + "\yueadd"
         If My.Computer.FileSystem.FileExists(path) Then     '如果文件存在
             If My.Computer.FileSystem.GetFileInfo(path).LastWriteTime.Date = Now.Date Then Exit Sub  '日期一致 
         End If

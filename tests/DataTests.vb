@@ -25,7 +25,9 @@ Public Class DataTests
                ri.RiDataGridView.Rows(2).Cells(1).Value = "复盘"
                ri.RiBindingNavigatorSaveItem.PerformClick()
                ri.RiDataGridView.Rows(1).Cells(1).Value = "周报"
-               ri.RiBindingSource.Position = 0
+               ' A second click on a cell starts its edit under Mono; the delete leaves it to the deleted row.
+               ri.RiDataGridView.CurrentCell = ri.RiDataGridView.Rows(0).Cells(1)
+               ri.RiDataGridView.BeginEdit(False)
                ri.BindingNavigatorDeleteItem.PerformClick()
                ri.RiBindingNavigatorSaveItem.PerformClick()
            End Sub)
@@ -76,6 +78,14 @@ Public Class DataTests
                month.YueBindingNavigatorSaveItem.PerformClick()
            End Sub)
         Assert.Equal({"20:交房租", "1:发工资"}, Column("SELECT Ri || ':' || NeiRong FROM yue ORDER BY xuhao"))
+        Ui(Sub()
+               Dim month = Forms.FormYue
+               month.YueDataGridView.CurrentCell = month.YueDataGridView.Rows(0).Cells(2)
+               month.YueDataGridView.BeginEdit(False)
+               month.BindingNavigatorDeleteItem.PerformClick()
+               month.YueBindingNavigatorSaveItem.PerformClick()
+           End Sub)
+        Assert.Equal({"1:发工资"}, Column("SELECT Ri || ':' || NeiRong FROM yue ORDER BY xuhao"))
         Assert.True(IO.File.Exists(AutoAddFile))
     End Sub
 
@@ -97,7 +107,7 @@ Public Class DataTests
         Ui(Sub() Forms.Formmini.Show())
         Assert.Equal(3, Sql("SELECT * FROM worklog").Rows.Count)
         ' The next day, Timer1 notices the new date and adds the daily item again.
-        For Each mark In {"RiAdd", "XingqiAdd", "YueAdd"}
+        For Each mark In {"riadd", "xingqiadd", "yueadd"}
             IO.File.SetLastWriteTime(IO.Path.Combine(Folder, mark), today.AddDays(-1))
         Next
         Ui(Sub()
@@ -110,13 +120,26 @@ Public Class DataTests
     <Fact>
     Public Sub J14_MissingTablesOpenTheUpgradeThatCreatesThem()
         FreshProgram()
+        Dim program = 桌面备忘录.My.MyProject.Application ' the start joins the framework's error handling
         Sql("DROP TABLE Ri; DROP TABLE xingqi")
         Ui(Sub()
-               Forms.FormXingQi.Show()
+               Forms.Formmini.Show()
+               Forms.Formmini.日备忘ToolStripMenuItem.PerformClick()
                Assert.True(Forms.FormPathAT.Visible)
                Forms.FormPathAT.ButtonUpdata.PerformClick()
+               ' A second 新添 while the new row has no 序号.
+               Dim ri = Forms.FormRi
+               ri.BindingNavigatorAddNewItem.PerformClick()
+               Dim button As Rectangle = ri.BindingNavigatorAddNewItem.Bounds
+               Send(ri.RiBindingNavigator, &H200, 0, button.X + 5, button.Y + 5)
+               Send(ri.RiBindingNavigator, &H201, 1, button.X + 5, button.Y + 5)
+               Send(ri.RiBindingNavigator, &H202, 0, button.X + 5, button.Y + 5)
+               Assert.True(ri.Visible)
+               Assert.True(Forms.Formmini.Visible)
            End Sub)
+        Assert.Contains(Messages, Function(m) m.Contains("no such table"))
         Assert.Contains("升级成功！", Messages)
+        Assert.Contains("Column 'xuhao' does not allow nulls.", Messages)
         Assert.Equal({"ri", "xingqi"}, Column("SELECT name FROM sqlite_master WHERE name IN ('ri', 'xingqi') ORDER BY name"))
     End Sub
 
@@ -180,10 +203,12 @@ Public Class DataTests
     Public Sub J18_J19_BackupCopiesTheDatabaseAndRestoreBringsItBack()
         FreshProgram()
         AddMemo(1, "备份前", "否")
-        IO.File.WriteAllText(IO.Path.Combine(Folder, "riadd"), "r")
+        Sql("INSERT INTO Ri VALUES ('每日事', 1)")
+        IO.File.WriteAllText(IO.Path.Combine(Folder, "autoadd.txt"), "autoadd")
         Dim backup As String = IO.Path.Combine(Folder, "set", "backup.ccj")
         Ui(Sub()
                Forms.Formmini.Show()
+               Assert.True(IO.File.Exists(IO.Path.Combine(Folder, "riadd")))
                Reply("OK", backup)
                Forms.Formmini.ButtonBack.PerformClick()
            End Sub)
@@ -195,7 +220,7 @@ Public Class DataTests
                Forms.Formmini.CaiDanIn.PerformClick()
                Assert.Equal("备份前", Forms.Formmini.WorklogDG.Rows(0).Cells("dgneirong").Value)
            End Sub)
-        Assert.Equal({"备份前"}, Column("SELECT 工作内容 FROM worklog"))
+        Assert.Equal({"备份前", "每日事" & Now.Month & "-" & Now.Day}, Column("SELECT 工作内容 FROM worklog ORDER BY 编号"))
         Assert.True(IO.File.Exists(IO.Path.Combine(Folder, "riadd")))
         Assert.Contains("数据已成功恢复！", Messages)
     End Sub

@@ -80,7 +80,8 @@ Friend Module Harness
             Dim input = box.Controls.OfType(Of TextBox)().FirstOrDefault()
             Dim isMessage As Boolean = box.GetType().Name = "MessageBoxForm"
             Dim isFileDialog As Boolean = box.GetType().Name = "DialogForm"
-            If Not isMessage AndAlso Not isFileDialog AndAlso Not (box.GetType() Is GetType(Form) AndAlso input IsNot Nothing) Then Continue For
+            Dim isError As Boolean = TypeOf box Is ThreadExceptionDialog
+            If Not isMessage AndAlso Not isFileDialog AndAlso Not isError AndAlso Not (box.GetType() Is GetType(Form) AndAlso input IsNot Nothing) Then Continue For
             If Not Answered.Add(box) Then Continue For
             Dim answer As String = Nothing
             SyncLock Replies
@@ -95,6 +96,10 @@ Friend Module Harness
                 Else
                     Click(buttons.First(Function(b) b.Text = If(answer, "Cancel")))
                 End If
+            ElseIf isError Then
+                ' The unhandled-exception dialog: its message, then Ignore (go on) unless told to Abort.
+                Messages.Add(box.Controls.OfType(Of Label)().First(Function(l) l.Name = "labelException").Text)
+                Click(buttons.First(Function(b) b.Text = If(answer, "&Ignore")))
             ElseIf isMessage Then
                 Messages.Add(CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)))
                 Click(If(buttons.FirstOrDefault(Function(b) b.Text = answer), buttons.First()))
@@ -134,7 +139,7 @@ Friend Module Harness
             Replies.Clear()
         End SyncLock
         Messages.Clear()
-        For Each name As String In New String() {"set", "worklog.mdb", "autoadd.txt", "RiAdd", "XingqiAdd", "YueAdd", "riadd", "xingqiadd", "yueadd", "autosave.ccj", "desktop.log"}
+        For Each name As String In New String() {"set", "worklog.mdb", "autoadd.txt", "riadd", "xingqiadd", "yueadd", "autosave.ccj", "desktop.log"}
             Dim path As String = IO.Path.Combine(Folder, name)
             If IO.Directory.Exists(path) Then IO.Directory.Delete(path, True)
             If IO.File.Exists(path) Then IO.File.Delete(path)
@@ -188,12 +193,13 @@ Friend Module UserInput
     End Sub
 
     ''' <summary>
-    ''' A window message to a control, handled as the window system delivers it: a mouse message
-    ''' (buttons held, at x, y) or a typed character.
+    ''' A window message to a control, handled as the window system delivers it (an error that leaves
+    ''' a handler goes to Application.ThreadException): a mouse message (buttons held, at x, y) or a
+    ''' typed character.
     ''' </summary>
     Public Sub Send(ByVal control As Control, ByVal windowMessage As Integer, ByVal wParam As Integer, Optional ByVal x As Integer = 5, Optional ByVal y As Integer = 5)
-        Dim m As Message = Message.Create(control.Handle, windowMessage, New IntPtr(wParam), New IntPtr(y << 16 Or x))
-        GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {m})
+        Dim deliver As Reflection.MethodInfo = GetType(NativeWindow).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
+        deliver.Invoke(Nothing, {control.Handle, [Enum].ToObject(deliver.GetParameters()(1).ParameterType, windowMessage), New IntPtr(wParam), New IntPtr(y << 16 Or x)})
         Application.DoEvents()
     End Sub
 
