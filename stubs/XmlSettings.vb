@@ -18,14 +18,16 @@ Namespace My
         Public Overrides Sub SetPropertyValues(ByVal context As SettingsContext, ByVal values As SettingsPropertyValueCollection)
             For Each value As SettingsPropertyValue In values
                 ' Reading the value first makes one neither stored before nor assigned use its default.
+                ' An XML value is written from its current value first: Mono still counts a default
+                ' changed in place (the memo types' Add and Remove) as the default.
                 Dim current As Object = value.PropertyValue
-                If value.UsingDefaultValue Then
-                    value.SerializedValue = value.Property.DefaultValue
-                ElseIf value.Property.SerializeAs = SettingsSerializeAs.Xml AndAlso current IsNot Nothing Then
+                If value.Property.SerializeAs = SettingsSerializeAs.Xml AndAlso current IsNot Nothing Then
                     Dim text As New IO.StringWriter
                     Dim serializer As New Xml.Serialization.XmlSerializer(value.Property.PropertyType)
                     serializer.Serialize(text, current)
                     value.SerializedValue = text.ToString()
+                ElseIf value.UsingDefaultValue Then
+                    value.SerializedValue = value.Property.DefaultValue
                 End If
             Next
             MyBase.SetPropertyValues(context, values)

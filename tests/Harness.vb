@@ -145,7 +145,11 @@ Friend Module Harness
             If IO.File.Exists(path) Then IO.File.Delete(path)
         Next
         Sql(IO.File.ReadAllText(IO.Path.Combine(Folder, "worklog.sql")))
-        Settings.Reset()
+        ' No stored settings, as on a machine where the program never ran.
+        Dim files = GetType(Configuration.LocalFileSettingsProvider).Assembly.GetType("System.Configuration.CustomizableFileSettingsProvider")
+        Dim stored As String = files.GetProperty("UserLocalFullPath", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing)
+        If IO.File.Exists(stored) Then IO.File.Delete(stored)
+        Settings.Reload()
         If Not firstRun Then
             Settings.First = False
             Settings.PathAutoSave = IO.Path.Combine(Folder, "autosave.ccj")
