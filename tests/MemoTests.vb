@@ -184,12 +184,17 @@ Public Class MemoTests
 
     <Fact>
     Public Sub J7_FullDisplayIsSavedAndTheListMenuSaveMakesTheBackup()
-        StartWithThreeMemos()
+        FreshProgram()
+        AddMemo(1, String.Join(" ", Enumerable.Repeat("一条很长的备忘", 12)), "否")
+        AddMemo(2, "二", "否")
         Ui(Sub()
+               Forms.Formmini.Show()
+               Dim rows = Forms.Formmini.WorklogDG.Rows
                Forms.Formmini.RightAll.PerformClick()
-               Assert.Equal(DataGridViewTriState.True, Forms.Formmini.WorklogDG.Columns("dgneirong").DefaultCellStyle.WrapMode)
+               Assert.True(rows(0).Height > 2 * rows(1).Height)
                Assert.True(Settings.DuoHang)
                Forms.Formmini.RightDanHang.PerformClick()
+               Assert.Equal(rows(1).Height, rows(0).Height)
                Assert.False(Settings.DuoHang)
                Reply("14")
                Forms.Formmini.RightDg_FontBiger.PerformClick()
@@ -231,6 +236,13 @@ Public Class MemoTests
                seek.Del.PerformClick()
                Reply("OK")
                seek.WorklogBindingNavigatorSaveItem.PerformClick()
+               ' 分行显示: a left click wraps the long memo, a right click brings it back to one line.
+               grid.Rows(0).Cells(1).Value = String.Join(" ", Enumerable.Repeat("一条很长的备忘", 12))
+               Dim mouseUp = GetType(ToolStripItem).GetMethod("OnMouseUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+               mouseUp.Invoke(seek.MultLine, {New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
+               Assert.True(grid.Rows(0).Height > 2 * grid.Rows(1).Height)
+               mouseUp.Invoke(seek.MultLine, {New MouseEventArgs(MouseButtons.Right, 1, 0, 0, 0)})
+               Assert.Equal(grid.Rows(1).Height, grid.Rows(0).Height)
            End Sub)
         Assert.Equal({"一:1", "三:2"}, Column("SELECT 工作内容 || ':' || 编号 FROM worklog ORDER BY 编号"))
         Assert.Contains("保存成功！", Messages)
