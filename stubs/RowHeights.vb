@@ -19,10 +19,11 @@ Friend Class WrappingTextBoxCell
 
     Protected Overrides Function GetPreferredSize(ByVal graphics As Graphics, ByVal cellStyle As DataGridViewCellStyle, ByVal rowIndex As Integer, ByVal constraintSize As Size) As Size
         Dim size As Size = MyBase.GetPreferredSize(graphics, cellStyle, rowIndex, constraintSize)
-        If cellStyle.WrapMode = DataGridViewTriState.True AndAlso FormattedValue IsNot Nothing Then
+        Dim formatted As Object = FormattedValue
+        If cellStyle.WrapMode = DataGridViewTriState.True AndAlso formatted IsNot Nothing Then
             ' Mono paints the text inside the cell's padding and right border, 3 px narrower and 4 px lower.
             Dim width As Integer = OwningColumn.Width - cellStyle.Padding.Horizontal - 3
-            Dim text As Size = TextRenderer.MeasureText(graphics, FormattedValue.ToString(), cellStyle.Font, New Size(width, 0), TextFormatFlags.TextBoxControl Or TextFormatFlags.WordBreak Or TextFormatFlags.NoPadding)
+            Dim text As Size = TextRenderer.MeasureText(graphics, formatted.ToString(), cellStyle.Font, New Size(width, 0), TextFormatFlags.TextBoxControl Or TextFormatFlags.WordBreak Or TextFormatFlags.NoPadding)
             size.Height = Math.Max(size.Height, text.Height + cellStyle.Padding.Vertical + 4)
         End If
         Return size
