@@ -51,7 +51,7 @@ Public Class FormAdd
         On Error Resume Next
         ComboBoxType.Items.Clear()
         Dim i As Short
-        For i = 0 To My.Settings.MyType.Count
+        For i = 0 To My.Settings.MyType.Count - 1
             ComboBoxType.Items.Add(My.Settings.MyType.Item(i))
         Next
     End Sub
@@ -139,6 +139,12 @@ Public Class FormAdd
         Debug.Print(Len(Lastdate.Text))
 
         Dim j As Integer
+        ' After a search only the found memos are loaded (adding stays off from then on), so the
+        ' deletion is written and every memo reloaded before the renumbering below.
+        If DelHao <> -1 And Not ToolStripButtonAdd.Enabled Then
+            WorklogTableAdapter.Update(WorkLogDataSet.worklog)
+            WorklogTableAdapter.Fill(WorkLogDataSet.worklog)
+        End If
         ' DelHao is the 0-based position of the deleted row, and -1 means there is nothing to
         ' renumber. It is skipped when the deleted row was the last one. Example: delete position
         ' 2 of 5, and the remaining rows at positions 2 and 3 get 编号 3 and 4.
@@ -160,8 +166,6 @@ Public Class FormAdd
             DelHao = -1
         End If
         Try
-            ' Content is reset before saving, so FormClosing treats the saved text as unchanged.
-            Content = TextBoxNR.Text
             ' Validate pushes control values into the row, EndEdit commits them, and Update writes
             ' them to the database. This order is needed so the last edit is included.
             Me.Validate()
@@ -169,9 +173,13 @@ Public Class FormAdd
             For Each b As Binding In WorklogBindingSource.CurrencyManager.Bindings : b.WriteValue() : Next
             WorklogBindingSource.EndEdit()
             WorklogTableAdapter.Update(WorkLogDataSet.worklog)
+            ' Content is reset once the text is saved, so FormClosing treats it as unchanged; a
+            ' failed save leaves it, and closing still asks.
+            Content = TextBoxNR.Text
             Me.Text = "数据已保存！"
-            ' The row being saved is the current one; after a search it need not sit at 编号 minus 1.
-            Dim Jingji As Boolean = CType(WorklogBindingSource.Current, DataRowView).Item(5)
+            ' The row being saved is the current one; after a search it need not sit at 编号 minus 1,
+            ' and once the last memo is deleted there is none.
+            Dim Jingji As Boolean = WorklogBindingSource.Current IsNot Nothing AndAlso CType(WorklogBindingSource.Current, DataRowView).Item(5)
             Debug.Print("Form_add.Jingji=" & Jingji)
             AutoSave()
             Formmini.GengXin()
@@ -190,7 +198,8 @@ Public Class FormAdd
 
     Private Sub BindingNavigatorDeleteItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorDeleteItem.Click
         ' Records where the deletion happened, so the next save can renumber the rows after it.
-        DelHao = Val(WorklogBindingSource.Position)
+        ' 编号 - 1 is the memo's position in the whole list, also in a search result.
+        DelHao = Val(编号TextBox.Text) - 1
     End Sub
     Private Sub 工作内容TextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
@@ -220,7 +229,7 @@ Public Class FormAdd
     Public Sub Setfont()
         FontDialogNR.ShowColor = True
         ' The chosen font and colour are saved to settings, so they carry over to later windows.
-        FontDialogNR.ShowDialog()
+        If FontDialogNR.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
         TextBoxNR.Font = FontDialogNR.Font
         TextBoxNR.ForeColor = FontDialogNR.Color
         My.Settings.MyAddFont = FontDialogNR.Font
@@ -232,7 +241,7 @@ Public Class FormAdd
         ' "@" is the default text offered in the search box.
         NamFind = InputBox("请输入要在工作内容中查找的字符：", "在工作内容中查找", "@")
         Dim CheckWord As Boolean = False
-        If Len(Text) > 0 Then
+        If Len(NamFind) > 0 Then
             Dim iw As Integer
             iw = TextBoxNR.Find(NamFind)
             If (iw >= 0) Then

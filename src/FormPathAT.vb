@@ -11,6 +11,11 @@ Public Class FormPathAT
         strconn = Application.StartupPath & "\worklog.mdb"
         Dim jjj23421 As OleDbConnection = New Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & strconn)
         jjj23421.Open()
+        ' Without the database nothing can be upgraded, so a failed open is reported and ends here.
+        If Err.Number <> 0 Then
+            MsgBox(Err.Description)
+            Exit Sub
+        End If
 
         ' xuhao holds up to 5 characters and xingqi up to 2.
         sql1C = "CREATE TABLE ri(xuhao text(5),neirong text)"
@@ -21,6 +26,7 @@ Public Class FormPathAT
 
         Dim cmd2C As New OleDbCommand(sql2C, jjj23421)
         cmd2C.ExecuteNonQuery()
+        jjj23421.Close()
 
         MsgBox("升级成功！")
 

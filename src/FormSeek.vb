@@ -38,7 +38,7 @@ Public Class FormSeek
 
         Catch ex As Exception
             MsgBox(ex.Message)
-
+            Exit Sub
 
         End Try
         MsgBox("保存成功！")
@@ -128,6 +128,8 @@ Public Class FormSeek
         Try
             Me.WorklogTableAdapter.Fill(Me.WorkLogDataSet.worklog)
         Catch ex As System.Exception
+            MsgBox(ex.Message)
+            Exit Sub
         End Try
         Add.Enabled = True
         Del.Enabled = True
@@ -265,10 +267,10 @@ Public Class FormSeek
 
     Private Sub FormSeek_ResizeEnd(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ResizeEnd
         ' The content column absorbs the whole change in window width. For example, going from 788
-        ' to 988 widens it from 280 to 480. A shrink below the column's MinimumWidth throws.
+        ' to 988 widens it from 280 to 480. A shrink stops at the column's MinimumWidth.
         Dim delta As Single = Me.Width - OldWidth
         With Me.WorklogDataGridView.Columns(1)
-            .Width += delta
+            .Width = Math.Max(.MinimumWidth, .Width + delta)
         End With
     End Sub
 

@@ -82,7 +82,7 @@ Public Class FormSet
             Me.ComboBoxType.Items.Clear()
             ' If MyType is Nothing or a read fails, the empty Catch drops the error and the list
             ' keeps the items added so far.
-            For i = 0 To My.Settings.MyType.Count
+            For i = 0 To My.Settings.MyType.Count - 1
                 Me.ComboBoxType.Items.Add(My.Settings.MyType(i))
             Next
         Catch ex
@@ -139,9 +139,9 @@ Public Class FormSet
     Private Sub Buttonaddressbrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAddressBrowse.Click
         MsgBox("此功能其实是设定一个文件名，单击【通讯录】时用系统默认的程序打开，您可以设置一个最常用的任意格式的文件。")
         ' Cleared first so the dialog does not start with its designer name. A cancelled dialog
-        ' returns this empty name, which is then saved and clears the stored contacts path.
+        ' keeps the stored contacts path.
         OpenFileDialog1.FileName = ""
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
         TextBoxAddress.Text = OpenFileDialog1.FileName
         My.Settings.PathAddress = TextBoxAddress.Text
         My.Settings.Save()

@@ -6,8 +6,8 @@ Public Class FormUnFinished
     Private Sub FormUnFinished_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         Me.Icon = My.Resources.MianOK
         Left = My.Computer.Screen.Bounds.Width - Width * 2
-        ' Every activation resizes from UnfinishedCount, e.g. 5 gives 5*17+30 = 115 px.
-        Me.Height = UnfinishedCount * 17 + 30
+        ' Every activation resizes from UnfinishedCount, 30 px per row as in Load, e.g. 5 gives 180 px.
+        Me.Height = UnfinishedCount * 30 + 30
         ' Uses the new Height, so the bottom edge sits 20 px above the screen bottom.
         Me.Top = My.Computer.Screen.Bounds.Height - Me.Height - 20
         Me.Left = My.Computer.Screen.Bounds.Width - Me.Width
@@ -26,6 +26,7 @@ Public Class FormUnFinished
         Icon = My.Resources.MianOK
         Try
             Me.WorklogTableAdapter.FillByNnFinished(Me.WorkLogDataSet.worklog)
+            UnfinishedCount = WorkLogDG.Rows.Count
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try

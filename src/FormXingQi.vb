@@ -187,7 +187,8 @@ Public Class FormXingQi
 
     Private Sub ButtonDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDel.Click
         ' The removal stays in the dataset until Save. Delete, Edit and Add stay disabled so that
-        ' Save renumbers before any new number is handed out.
+        ' Save renumbers before any new number is handed out. An empty list has nothing to remove.
+        If XingqiBindingSource.Count = 0 Then Exit Sub
         XingqiBindingSource.RemoveCurrent()
         DelStata = True
         ButtonDel.Enabled = False

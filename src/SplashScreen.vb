@@ -4,7 +4,7 @@ Public NotInheritable Class SplashScreen
         Me.LabelaVer.Text = Ver
 
         ' Year and month come from the exe file's creation time, e.g. "2009.7".
-        With My.Computer.FileSystem.GetFileInfo(Application.StartupPath & "\桌面备忘录.exe").CreationTime
+        With My.Computer.FileSystem.GetFileInfo(Application.ExecutablePath).CreationTime
             Me.Label6.Text = "2007.11-" & .Year & "." & .Month
         End With
     End Sub

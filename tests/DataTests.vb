@@ -42,6 +42,7 @@ Public Class DataTests
                Forms.Formmini.Show()
                Forms.Formmini.每周ToolStripMenuItem.PerformClick()
                Dim week = Forms.FormXingQi
+               week.ButtonDel.PerformClick()
                For Each item In {"1:周一例会", "5:周五总结", "0:周日休息"}
                    week.ButtonAdd.PerformClick()
                    week.XingQiDomainUpDown.SelectedItem = item.Split(":"c)(0)
@@ -126,6 +127,11 @@ Public Class DataTests
                Forms.Formmini.Show()
                Forms.Formmini.日备忘ToolStripMenuItem.PerformClick()
                Assert.True(Forms.FormPathAT.Visible)
+               ' Without the database the upgrade reports the failure, not success.
+               IO.File.Move(IO.Path.Combine(Folder, "worklog.mdb"), IO.Path.Combine(Folder, "away.mdb"))
+               Forms.FormPathAT.ButtonUpdata.PerformClick()
+               IO.File.Move(IO.Path.Combine(Folder, "away.mdb"), IO.Path.Combine(Folder, "worklog.mdb"))
+               Assert.DoesNotContain("升级成功！", Messages)
                Forms.FormPathAT.ButtonUpdata.PerformClick()
                ' A second 新添 while the new row has no 序号.
                Dim ri = Forms.FormRi

@@ -84,6 +84,36 @@ Public Class MemoTests
                add.WorklogBindingNavigatorSaveItem.PerformClick()
            End Sub)
         Assert.Equal({"二改:1", "三:2"}, Column("SELECT 工作内容 || ':' || 编号 FROM worklog ORDER BY 编号"))
+        ' Deleting every memo leaves no current row; the save still refreshes the main list.
+        Ui(Sub()
+               Dim add = Forms.FormAdd
+               add.BindingNavigatorDeleteItem.PerformClick()
+               add.BindingNavigatorDeleteItem.PerformClick()
+               add.WorklogBindingNavigatorSaveItem.PerformClick()
+               Assert.Equal(0, Forms.Formmini.WorklogDG.Rows.Count)
+           End Sub)
+        Assert.Empty(Messages)
+    End Sub
+
+    <Fact>
+    Public Sub J3_DeletingAFoundMemoRenumbersTheWholeList()
+        FreshProgram()
+        AddMemo(1, "苹果", "否")
+        AddMemo(2, "香蕉", "否")
+        AddMemo(3, "苹果派", "否")
+        AddMemo(4, "樱桃", "否")
+        Ui(Sub()
+               Forms.Formmini.Show()
+               Forms.Formmini.ButtonAdd.PerformClick()
+               Dim add = Forms.FormAdd
+               ClickAndType(add.TextBoxFind, "苹果")
+               add.ToolStripButtonFind.PerformClick()
+               Assert.Equal(2, add.WorklogBindingSource.Count)
+               add.WorklogBindingSource.Position = 0
+               add.BindingNavigatorDeleteItem.PerformClick()
+               add.WorklogBindingNavigatorSaveItem.PerformClick()
+           End Sub)
+        Assert.Equal({"香蕉:1", "苹果派:2", "樱桃:3"}, Column("SELECT 工作内容 || ':' || 编号 FROM worklog ORDER BY 编号"))
     End Sub
 
     <Fact>
@@ -100,6 +130,11 @@ Public Class MemoTests
                add.WorklogBindingNavigatorSaveItem.PerformClick()
                Assert.Equal("三改", Forms.Formmini.WorklogDG.Rows(2).Cells("dgneirong").Value)
                add.TextBoxNR.Text = "未保存"
+               ' A save that fails keeps the text unsaved, so save-and-close asks too.
+               Sql("CREATE TRIGGER locked BEFORE UPDATE ON worklog BEGIN SELECT RAISE(ABORT, 'database is locked'); END")
+               Reply("OK", "No")
+               add.ToolStripButton_SaveClose.PerformClick()
+               Assert.True(add.Visible)
                Reply("No")
                add.Close()
                Assert.True(add.Visible)
@@ -247,6 +282,21 @@ Public Class MemoTests
         Assert.Equal({"一:1", "三:2"}, Column("SELECT 工作内容 || ':' || 编号 FROM worklog ORDER BY 编号"))
         Assert.Contains("保存成功！", Messages)
         Assert.True(IO.File.Exists(Settings.PathAutoSave))
+        ' A save that fails is not reported as saved; a window shrunk a lot keeps the content column.
+        Sql("CREATE TRIGGER locked BEFORE UPDATE ON worklog BEGIN SELECT RAISE(ABORT, 'database is locked'); END")
+        Messages.Clear()
+        Ui(Sub()
+               Dim seek = Forms.FormSeek
+               seek.WorklogDataGridView.Rows(1).Cells(1).Value = "改了"
+               seek.WorklogBindingNavigatorSaveItem.PerformClick()
+               Dim resize = Function(name As String) GetType(Form).GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+               resize("OnResizeBegin").Invoke(seek, {EventArgs.Empty})
+               seek.Width -= seek.WorklogDataGridView.Columns(1).Width
+               resize("OnResizeEnd").Invoke(seek, {EventArgs.Empty})
+               Assert.Equal(seek.WorklogDataGridView.Columns(1).MinimumWidth, seek.WorklogDataGridView.Columns(1).Width)
+           End Sub)
+        Assert.Contains(Messages, Function(m) m.Contains("database is locked"))
+        Assert.DoesNotContain("保存成功！", Messages)
     End Sub
 
     <Fact>

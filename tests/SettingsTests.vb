@@ -92,6 +92,10 @@ Public Class SettingsTests
            End Sub)
         Assert.Contains(Messages, Function(m) m.StartsWith("没有设置通讯录所在位置"))
         Settings.PathAddress = IO.Path.Combine(Folder, "worklog.sql")
+        ' A cancelled file dialog in the settings keeps the address book.
+        Reply("OK", "Cancel")
+        Ui(Sub() Forms.FormSet.ButtonAddressBrowse.PerformClick())
+        Assert.Equal(IO.Path.Combine(Folder, "worklog.sql"), Settings.PathAddress)
         Ui(Sub() Forms.Formmini.通讯录ToolStripMenuItem1.PerformClick())
         Assert.Equal({Settings.PathAddress}, DesktopLog())
         Settings.PathAddress = IO.Path.Combine(Folder, "missing.txt")
