@@ -377,8 +377,14 @@ Partial Public Class Formmini
             ' Path, reading straight from the worklog table in the mdb file.
             Dim sql As String = "select * into [Excel 8.0;database=" + Path + "].worklog from worklog"
             Dim command As OleDbCommand = New OleDbCommand(sql, database)
-            command.ExecuteNonQuery()
-            database.Close()
+            Try
+                command.ExecuteNonQuery()
+            Catch ex As Exception
+                MsgBox(ex.Message)
+                Exit Sub
+            Finally
+                database.Close()
+            End Try
 
             Dim Selected As String = MsgBox("成功导出到" & Path & vbCrLf & "需要打开该文件吗？", vbYesNo)
             Try
@@ -415,31 +421,40 @@ Partial Public Class Formmini
                 End With
                 Dim savepath As String = SaveFileDialog.FileName
                 ' The file at ProgrameDir is copied to savepath and replaces any existing file of
-                ' that name.
+                ' that name. A failed copy is no backup: it is reported, and nothing more is done.
+                Err.Clear()
+                ' Mono empties a file copied onto itself; .NET refuses that copy, and so does this.
+                If String.Equals(savepath, ProgrameDir.Replace("\", IO.Path.DirectorySeparatorChar), StringComparison.OrdinalIgnoreCase) Then Err.Raise(75, , "Sharing violation on path " & savepath) Else _
                 My.Computer.FileSystem.CopyFile(ProgrameDir, savepath, True)
+                If Err.Number <> 0 Then
+                    FormMsg.Close()
+                    MsgBox(Err.Description)
+                    Exit Sub
+                End If
                 ' The companion files riadd, xingqiadd and yueadd always sit beside the backup
                 ' under fixed names, so one folder holds only one set. Any older set there is
-                ' removed first.
+                ' removed first. A backup in the program folder itself leaves the live ones as they are.
                 Dim partpath As String = My.Computer.FileSystem.GetParentPath(savepath)
+                If Not String.Equals(partpath, Application.StartupPath, StringComparison.OrdinalIgnoreCase) Then
+                    My.Computer.FileSystem.DeleteFile(partpath & "\riadd")
+                    My.Computer.FileSystem.DeleteFile(partpath & "\xingqiadd")
+                    My.Computer.FileSystem.DeleteFile(partpath & "\yueadd")
 
-                My.Computer.FileSystem.DeleteFile(partpath & "\riadd")
-                My.Computer.FileSystem.DeleteFile(partpath & "\xingqiadd")
-                My.Computer.FileSystem.DeleteFile(partpath & "\yueadd")
-
-                Dim xingqiaddressout As String = Application.StartupPath & "\xingqiadd"
-                Dim riaddressout As String = Application.StartupPath & "\riadd"
-                Dim yueaddressout As String = Application.StartupPath & "\yueadd"
-                If My.Computer.FileSystem.FileExists(xingqiaddressout) Then
-                    ' Backup copies xingqiadd to riadd and riadd to xingqiadd, and restore does
-                    ' the same exchange, so a backup followed by a restore puts each file back
-                    ' under its own name. Changing one side alone breaks that round trip.
-                    My.Computer.FileSystem.CopyFile(xingqiaddressout, partpath & "\riadd", True)
-                End If
-                If My.Computer.FileSystem.FileExists(riaddressout) Then
-                    My.Computer.FileSystem.CopyFile(riaddressout, partpath & "\xingqiadd", True)
-                End If
-                If My.Computer.FileSystem.FileExists(yueaddressout) Then
-                    My.Computer.FileSystem.CopyFile(yueaddressout, partpath & "\yueadd", True)
+                    Dim xingqiaddressout As String = Application.StartupPath & "\xingqiadd"
+                    Dim riaddressout As String = Application.StartupPath & "\riadd"
+                    Dim yueaddressout As String = Application.StartupPath & "\yueadd"
+                    If My.Computer.FileSystem.FileExists(xingqiaddressout) Then
+                        ' Backup copies xingqiadd to riadd and riadd to xingqiadd, and restore does
+                        ' the same exchange, so a backup followed by a restore puts each file back
+                        ' under its own name. Changing one side alone breaks that round trip.
+                        My.Computer.FileSystem.CopyFile(xingqiaddressout, partpath & "\riadd", True)
+                    End If
+                    If My.Computer.FileSystem.FileExists(riaddressout) Then
+                        My.Computer.FileSystem.CopyFile(riaddressout, partpath & "\xingqiadd", True)
+                    End If
+                    If My.Computer.FileSystem.FileExists(yueaddressout) Then
+                        My.Computer.FileSystem.CopyFile(yueaddressout, partpath & "\yueadd", True)
+                    End If
                 End If
                 ' A file dialog can leave the process current directory at the chosen folder.
                 ' Resetting it keeps relative paths resolving against the program folder.
@@ -474,26 +489,39 @@ Partial Public Class Formmini
                 End With
                 Dim savepath As String = OpenFileDialog.FileName
                 ' The chosen file overwrites the live database. The dialog also allows all files,
-                ' so whatever file is picked is copied over it.
+                ' so whatever file is picked is copied over it. A failed copy restores nothing and
+                ' says so.
+                Err.Clear()
+                ' Mono empties a file copied onto itself; .NET refuses that copy, and so does this.
+                If String.Equals(savepath, ProgrameDir.Replace("\", IO.Path.DirectorySeparatorChar), StringComparison.OrdinalIgnoreCase) Then Err.Raise(75, , "Sharing violation on path " & savepath) Else _
                 My.Computer.FileSystem.CopyFile(savepath, ProgrameDir, True)
+                If Err.Number <> 0 Then
+                    FormMsg.Close()
+                    MsgBox(Err.Description)
+                    Exit Sub
+                End If
                 Dim partpath As String = My.Computer.FileSystem.GetParentPath(savepath)
-                Dim xingqiaddressout As String = partpath & "\xingqiadd"
-                Dim riaddressout As String = partpath & "\riadd"
-                Dim yueaddressout As String = partpath & "\yueadd"
-                My.Computer.FileSystem.DeleteFile(Application.StartupPath & "\riadd")
-                My.Computer.FileSystem.DeleteFile(Application.StartupPath & "\xingqiadd")
-                My.Computer.FileSystem.DeleteFile(Application.StartupPath & "\yueadd")
+                ' A backup in the program folder itself has the live companion files beside it,
+                ' which stay as they are.
+                If Not String.Equals(partpath, Application.StartupPath, StringComparison.OrdinalIgnoreCase) Then
+                    Dim xingqiaddressout As String = partpath & "\xingqiadd"
+                    Dim riaddressout As String = partpath & "\riadd"
+                    Dim yueaddressout As String = partpath & "\yueadd"
+                    My.Computer.FileSystem.DeleteFile(Application.StartupPath & "\riadd")
+                    My.Computer.FileSystem.DeleteFile(Application.StartupPath & "\xingqiadd")
+                    My.Computer.FileSystem.DeleteFile(Application.StartupPath & "\yueadd")
 
-                ' This is the same name exchange as in backup, applied in the other direction, so
-                ' files come back under the names they had before the backup.
-                If My.Computer.FileSystem.FileExists(xingqiaddressout) Then
-                    My.Computer.FileSystem.CopyFile(xingqiaddressout, Application.StartupPath & "\riadd", True)
-                End If
-                If My.Computer.FileSystem.FileExists(riaddressout) Then
-                    My.Computer.FileSystem.CopyFile(riaddressout, Application.StartupPath & "\xingqiadd", True)
-                End If
-                If My.Computer.FileSystem.FileExists(yueaddressout) Then
-                    My.Computer.FileSystem.CopyFile(yueaddressout, Application.StartupPath & "\yueadd", True)
+                    ' This is the same name exchange as in backup, applied in the other direction, so
+                    ' files come back under the names they had before the backup.
+                    If My.Computer.FileSystem.FileExists(xingqiaddressout) Then
+                        My.Computer.FileSystem.CopyFile(xingqiaddressout, Application.StartupPath & "\riadd", True)
+                    End If
+                    If My.Computer.FileSystem.FileExists(riaddressout) Then
+                        My.Computer.FileSystem.CopyFile(riaddressout, Application.StartupPath & "\xingqiadd", True)
+                    End If
+                    If My.Computer.FileSystem.FileExists(yueaddressout) Then
+                        My.Computer.FileSystem.CopyFile(yueaddressout, Application.StartupPath & "\yueadd", True)
+                    End If
                 End If
                 AutoAdd()
                 FormMsg.Close()
@@ -554,12 +582,14 @@ Partial Public Class Formmini
     End Sub
 
     Private Sub RightDGJinji_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RightDGJinji.Click
-
+        ' An empty list has no current row to change.
+        If WorklogDG.CurrentRow Is Nothing Then Exit Sub
         WorklogDG.CurrentRow.Cells("dgjinji").Value = True
         Call GengXin()
     End Sub
 
     Private Sub RightDJFinish_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RightDJ_Finish.Click
+        If WorklogDG.CurrentRow Is Nothing Then Exit Sub
         Dim Note As String = WorklogDG.CurrentRow.Cells("DGneirong").Value.ToString
         ' Long memos are cut for the prompt. A 100-character memo shows its first 60 characters
         ' followed by "......".
@@ -581,6 +611,7 @@ Partial Public Class Formmini
     End Sub
 
     Private Sub RightDGBuJinji_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RightDGBuJinji.Click
+        If WorklogDG.CurrentRow Is Nothing Then Exit Sub
         WorklogDG.CurrentRow.Cells("dgjinji").Value = False
         Call GengXin()
     End Sub

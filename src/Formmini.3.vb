@@ -132,6 +132,7 @@ Partial Public Class Formmini
             ' below the page edge is not printed.
             Dim ft As New Font("宋体", Fsize, System.Drawing.FontStyle.Regular, GraphicsUnit.Point)
             e.Graphics.DrawString(Con, ft, Brushes.Black, 30, 30)
+            ft.Dispose()
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -224,8 +225,8 @@ Partial Public Class Formmini
 
     Private Sub RightDg_FontBiger_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RightDg_FontBiger.Click
         Dim FontB As Object = InputBox("请输入字体大小，以数字表示，14与四号字相当。" & vbCrLf & vbCrLf & "注：此操作将取消按行数自动设置窗体高度功能。")
-        If FontB <> "" Then
-            ' CInt rounds, so "12.7" gives 13 and "14.5" gives 14. Non-numeric text throws here.
+        If IsNumeric(FontB) AndAlso CInt(FontB) > 0 Then
+            ' CInt rounds, so "12.7" gives 13 and "14.5" gives 14. Other text changes nothing.
             Dim fb As New Font("宋体", CInt(FontB))
             WorklogDG.Font = fb
             WorklogDG.AutoResizeRows()
@@ -243,9 +244,10 @@ Partial Public Class Formmini
             CheckBoxHide.Enabled = False
             My.Settings.FrmCenter = True
             My.Settings.Save()
+            ' Width is set first so the centring uses the new width.
+            Me.Width = 400
             Me.Left = (My.Computer.Screen.Bounds.Width - Me.Width) / 2
             Me.Top = (My.Computer.Screen.Bounds.Height - Me.Height) / 2
-            Me.Width = 400
             WorklogDG.AutoResizeRows()
         Else
             ButtonPosition.Text = "中"

@@ -16,10 +16,13 @@ Partial Public Class Formmini
             Me.WorklogTableAdapter.Update(Me.WorkLogDataSet.worklog)
         Catch ex As Exception
             ' Old databases are detected by the exact text of the Jet error raised when a query
-            ' names a column the table lacks. A message in any other wording falls through to the
-            ' generic error box.
+            ' names a column the table lacks. Any other failure is shown, and the list is not
+            ' refilled, so its unsaved edits stay for the next save.
             If ex.Message = "至少一个参数没有被指定值。" Then
                 MsgBox("OK")
+            Else
+                MsgBox(ex.Message)
+                Exit Sub
             End If
         End Try
         Try
@@ -45,6 +48,7 @@ Partial Public Class Formmini
                 strSql = "alter table worklog add column 备注3 char(50)"
                 cmd = New OleDb.OleDbCommand(strSql, cnn)
                 cmd.ExecuteNonQuery()
+                cnn.Close()
                 MsgBox("数据库升级成功!")
                 ' If this refill also fails, the exception is not caught here.
                 Me.WorklogTableAdapter.FillByNnFinished(Me.WorkLogDataSet.worklog)
@@ -381,6 +385,9 @@ Partial Public Class Formmini
                     Me.Left = My.Computer.Screen.Bounds.Width - Me.Width
 
                 End If
+            Else
+                ' While the window is shown the count starts over, so it measures the time hidden.
+                Shijian = 0
             End If
         End If
 

@@ -229,6 +229,29 @@ Public Class DataTests
         Assert.Equal({"备份前", "每日事" & Now.Month & "-" & Now.Day}, Column("SELECT 工作内容 FROM worklog ORDER BY 编号"))
         Assert.True(IO.File.Exists(IO.Path.Combine(Folder, "riadd")))
         Assert.Contains("数据已成功恢复！", Messages)
+        ' A copy that fails is reported, not announced as done.
+        Dim here As String = IO.Path.Combine(Folder, "here.ccj")
+        IO.File.Delete(here)
+        IO.File.Move(IO.Path.Combine(Folder, "worklog.mdb"), IO.Path.Combine(Folder, "away.mdb"))
+        Messages.Clear()
+        Ui(Sub()
+               Reply("OK", here)
+               Forms.Formmini.ButtonBack.PerformClick()
+               IO.File.Move(IO.Path.Combine(Folder, "away.mdb"), IO.Path.Combine(Folder, "worklog.mdb"))
+               Reply("OK", IO.Path.Combine(Folder, "worklog.mdb"))
+               Forms.Formmini.CaiDanIn.PerformClick()
+           End Sub)
+        Assert.DoesNotContain(Messages, Function(m) m.StartsWith("数据已成功备份到") OrElse m = "数据已成功恢复！")
+        ' In the program folder itself the live companion files stay as they are.
+        IO.File.WriteAllText(IO.Path.Combine(Folder, "xingqiadd"), "周")
+        Ui(Sub()
+               Reply("OK", here)
+               Forms.Formmini.ButtonBack.PerformClick()
+               Reply("OK", here)
+               Forms.Formmini.CaiDanIn.PerformClick()
+           End Sub)
+        Assert.Equal("周", IO.File.ReadAllText(IO.Path.Combine(Folder, "xingqiadd")))
+        Assert.Equal(2, Sql("SELECT * FROM worklog").Rows.Count)
     End Sub
 
     <Fact>

@@ -197,6 +197,15 @@ Public Class MemoTests
         Assert.Equal("是", row("完成状态"))
         Assert.StartsWith("完成时间:", CStr(row("备注")))
         Assert.True(IO.File.Exists(Settings.PathAutoSave))
+        ' A save that fails is shown, and the memo stays in the list.
+        Sql("CREATE TRIGGER locked BEFORE UPDATE ON worklog BEGIN SELECT RAISE(ABORT, 'database is locked'); END")
+        Ui(Sub()
+               SelectMainRow(0)
+               Reply("Yes")
+               Forms.Formmini.RightDJ_Finish.PerformClick()
+               Assert.Equal(2, Forms.Formmini.WorklogDG.Rows.Count)
+           End Sub)
+        Assert.Contains(Messages, Function(m) m.Contains("database is locked"))
     End Sub
 
     <Fact>
@@ -215,6 +224,15 @@ Public Class MemoTests
                Forms.Formmini.RightDGBuJinji.PerformClick()
            End Sub)
         Assert.Equal({"False", "False", "False"}, Column("SELECT 紧急 FROM worklog ORDER BY 编号"))
+        ' With every memo finished the list is empty, and its menu changes nothing.
+        Sql("UPDATE worklog SET 完成状态 = '是'")
+        Ui(Sub()
+               Forms.Formmini.RightDG_save.PerformClick()
+               Assert.Equal(0, Forms.Formmini.WorklogDG.Rows.Count)
+               Forms.Formmini.RightDGJinji.PerformClick()
+               Forms.Formmini.RightDGBuJinji.PerformClick()
+               Forms.Formmini.RightDJ_Finish.PerformClick()
+           End Sub)
     End Sub
 
     <Fact>
@@ -232,6 +250,8 @@ Public Class MemoTests
                Assert.Equal(rows(1).Height, rows(0).Height)
                Assert.False(Settings.DuoHang)
                Reply("14")
+               Forms.Formmini.RightDg_FontBiger.PerformClick()
+               Reply("十四")
                Forms.Formmini.RightDg_FontBiger.PerformClick()
                Dim cell = Forms.Formmini.WorklogDG.Rows(0).Cells("dgneirong")
                Assert.Equal(14, CInt(cell.InheritedStyle.Font.Size))

@@ -128,8 +128,13 @@ Public Class TimerTests
                Assert.True(main.TopMost)
                Assert.True(IO.File.Exists(IO.Path.Combine(Folder, "set", "top")))
                main.ButtonPosition.PerformClick()
+               ' Time spent shown does not count: hidden now, the window stays hidden.
+               main.Shijian = Settings.MyTishiShijian * 60
+               Tick()
                UserClick(main.CheckBoxHide)
                Assert.True(IO.File.Exists(IO.Path.Combine(Folder, "set", "hide")))
+               Tick()
+               Assert.True(main.CheckBoxHide.Checked)
                main.Shijian = Settings.MyTishiShijian * 60
                Tick()
                Assert.False(main.CheckBoxHide.Checked)
