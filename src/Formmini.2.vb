@@ -399,6 +399,23 @@ Partial Public Class Formmini
 
     End Sub
 
+    ''' <summary>
+    ''' The copy of backup and restore: True once source replaces target; a failure is shown, with
+    ''' the progress window closed, and gives False.
+    ''' </summary>
+    Private Function CopyDatabase(ByVal source As String, ByVal target As String) As Boolean
+        Try
+            ' Mono empties a file copied onto itself; .NET refuses that copy, and so does this.
+            If String.Equals(source.Replace("\", IO.Path.DirectorySeparatorChar), target.Replace("\", IO.Path.DirectorySeparatorChar), StringComparison.OrdinalIgnoreCase) Then Throw New IO.IOException("Sharing violation on path " & source)
+            My.Computer.FileSystem.CopyFile(source, target, True)
+            Return True
+        Catch ex As Exception
+            FormMsg.Close()
+            MsgBox(ex.Message)
+            Return False
+        End Try
+    End Function
+
     Private Sub CaiDanOut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CaiDanOut.Click
         Dim select1 As String = MsgBox("即将进行数据库备份，确定吗？", vbOKCancel, "备份...")
         ' From here on, any failing file step is skipped and the next one still runs. This
@@ -422,15 +439,7 @@ Partial Public Class Formmini
                 Dim savepath As String = SaveFileDialog.FileName
                 ' The file at ProgrameDir is copied to savepath and replaces any existing file of
                 ' that name. A failed copy is no backup: it is reported, and nothing more is done.
-                Err.Clear()
-                ' Mono empties a file copied onto itself; .NET refuses that copy, and so does this.
-                If String.Equals(savepath, ProgrameDir.Replace("\", IO.Path.DirectorySeparatorChar), StringComparison.OrdinalIgnoreCase) Then Err.Raise(75, , "Sharing violation on path " & savepath) Else _
-                My.Computer.FileSystem.CopyFile(ProgrameDir, savepath, True)
-                If Err.Number <> 0 Then
-                    FormMsg.Close()
-                    MsgBox(Err.Description)
-                    Exit Sub
-                End If
+                If Not CopyDatabase(ProgrameDir, savepath) Then Exit Sub
                 ' The companion files riadd, xingqiadd and yueadd always sit beside the backup
                 ' under fixed names, so one folder holds only one set. Any older set there is
                 ' removed first. A backup in the program folder itself leaves the live ones as they are.
@@ -491,15 +500,7 @@ Partial Public Class Formmini
                 ' The chosen file overwrites the live database. The dialog also allows all files,
                 ' so whatever file is picked is copied over it. A failed copy restores nothing and
                 ' says so.
-                Err.Clear()
-                ' Mono empties a file copied onto itself; .NET refuses that copy, and so does this.
-                If String.Equals(savepath, ProgrameDir.Replace("\", IO.Path.DirectorySeparatorChar), StringComparison.OrdinalIgnoreCase) Then Err.Raise(75, , "Sharing violation on path " & savepath) Else _
-                My.Computer.FileSystem.CopyFile(savepath, ProgrameDir, True)
-                If Err.Number <> 0 Then
-                    FormMsg.Close()
-                    MsgBox(Err.Description)
-                    Exit Sub
-                End If
+                If Not CopyDatabase(savepath, ProgrameDir) Then Exit Sub
                 Dim partpath As String = My.Computer.FileSystem.GetParentPath(savepath)
                 ' A backup in the program folder itself has the live companion files beside it,
                 ' which stay as they are.

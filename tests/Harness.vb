@@ -180,6 +180,11 @@ Friend Module Harness
         Return table
     End Function
 
+    ''' <summary>Makes every later update of a worklog row fail, as a locked database does.</summary>
+    Public Sub RefuseUpdates()
+        Sql("CREATE TRIGGER locked BEFORE UPDATE ON worklog BEGIN SELECT RAISE(ABORT, 'database is locked'); END")
+    End Sub
+
     ''' <summary>What the desktop's stand-in was handed to open, a line each.</summary>
     Public Function DesktopLog() As String()
         Return IO.File.ReadAllLines(IO.Path.Combine(Folder, "desktop.log"))

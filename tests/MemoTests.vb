@@ -97,23 +97,19 @@ Public Class MemoTests
 
     <Fact>
     Public Sub J3_DeletingAFoundMemoRenumbersTheWholeList()
-        FreshProgram()
-        AddMemo(1, "苹果", "否")
-        AddMemo(2, "香蕉", "否")
-        AddMemo(3, "苹果派", "否")
-        AddMemo(4, "樱桃", "否")
+        StartWithThreeMemos()
+        AddMemo(4, "三二", "否")
         Ui(Sub()
-               Forms.Formmini.Show()
                Forms.Formmini.ButtonAdd.PerformClick()
                Dim add = Forms.FormAdd
-               ClickAndType(add.TextBoxFind, "苹果")
+               ClickAndType(add.TextBoxFind, "二")
                add.ToolStripButtonFind.PerformClick()
                Assert.Equal(2, add.WorklogBindingSource.Count)
                add.WorklogBindingSource.Position = 0
                add.BindingNavigatorDeleteItem.PerformClick()
                add.WorklogBindingNavigatorSaveItem.PerformClick()
            End Sub)
-        Assert.Equal({"香蕉:1", "苹果派:2", "樱桃:3"}, Column("SELECT 工作内容 || ':' || 编号 FROM worklog ORDER BY 编号"))
+        Assert.Equal({"一:1", "三:2", "三二:3"}, Column("SELECT 工作内容 || ':' || 编号 FROM worklog ORDER BY 编号"))
     End Sub
 
     <Fact>
@@ -131,7 +127,7 @@ Public Class MemoTests
                Assert.Equal("三改", Forms.Formmini.WorklogDG.Rows(2).Cells("dgneirong").Value)
                add.TextBoxNR.Text = "未保存"
                ' A save that fails keeps the text unsaved, so save-and-close asks too.
-               Sql("CREATE TRIGGER locked BEFORE UPDATE ON worklog BEGIN SELECT RAISE(ABORT, 'database is locked'); END")
+               RefuseUpdates()
                Reply("OK", "No")
                add.ToolStripButton_SaveClose.PerformClick()
                Assert.True(add.Visible)
@@ -198,7 +194,7 @@ Public Class MemoTests
         Assert.StartsWith("完成时间:", CStr(row("备注")))
         Assert.True(IO.File.Exists(Settings.PathAutoSave))
         ' A save that fails is shown, and the memo stays in the list.
-        Sql("CREATE TRIGGER locked BEFORE UPDATE ON worklog BEGIN SELECT RAISE(ABORT, 'database is locked'); END")
+        RefuseUpdates()
         Ui(Sub()
                SelectMainRow(0)
                Reply("Yes")
@@ -303,7 +299,7 @@ Public Class MemoTests
         Assert.Contains("保存成功！", Messages)
         Assert.True(IO.File.Exists(Settings.PathAutoSave))
         ' A save that fails is not reported as saved; a window shrunk a lot keeps the content column.
-        Sql("CREATE TRIGGER locked BEFORE UPDATE ON worklog BEGIN SELECT RAISE(ABORT, 'database is locked'); END")
+        RefuseUpdates()
         Messages.Clear()
         Ui(Sub()
                Dim seek = Forms.FormSeek
