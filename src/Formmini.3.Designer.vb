@@ -1,4 +1,0 @@
-Partial Class Formmini
-    Inherits System.Windows.Forms.Form
-
-End Class
