@@ -59,11 +59,11 @@ Public Class FormAdd
     Public FromeAdd As Boolean
     Private Sub FormAdd_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Dim msg As String
-        ' Content is the text captured at load or at the last save. Result 7 is No, which cancels
-        ' the close.
+        ' Content is the text captured at load or at the last save. No cancels the
+        ' close.
         If TextBoxNR.Text <> Content Then
             msg = MsgBox("即将关闭已打开的修改窗口，数据未保存，确定关闭吗？", MsgBoxStyle.YesNo)
-            If msg = 7 Then e.Cancel = True
+            If msg = vbNo Then e.Cancel = True
         End If
     End Sub
     Private Sub FormAdd_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -92,9 +92,9 @@ Public Class FormAdd
         Me.Show()
         Content = TextBoxNR.Text
 
-        ' Column 6 is read as a Date. If it cannot be converted, On Error Resume Next leaves d1 at
+        ' 备注2 is read as a Date. If it cannot be converted, On Error Resume Next leaves d1 at
         ' its default value, which is not after 1900-1-1, so the current time is used instead.
-        Dim d1 As Date = WorklogBindingSource.Current(6)
+        Dim d1 As Date = WorklogBindingSource.Current("备注2")
 
         If d1 > CDate("1900-1-1") Then
             DateTimePicker1.Value = d1.Date
@@ -179,7 +179,7 @@ Public Class FormAdd
             Me.Text = "数据已保存！"
             ' The row being saved is the current one; after a search it need not sit at 编号 minus 1,
             ' and once the last memo is deleted there is none.
-            Dim Jingji As Boolean = WorklogBindingSource.Current IsNot Nothing AndAlso CType(WorklogBindingSource.Current, DataRowView).Item(5)
+            Dim Jingji As Boolean = WorklogBindingSource.Current IsNot Nothing AndAlso CType(WorklogBindingSource.Current, DataRowView).Item("紧急")
             Debug.Print("Form_add.Jingji=" & Jingji)
             AutoSave()
             Formmini.GengXin()

@@ -388,8 +388,7 @@ Partial Public Class Formmini
 
             Dim Selected As String = MsgBox("成功导出到" & Path & vbCrLf & "需要打开该文件吗？", vbYesNo)
             Try
-                ' 6 is the value of vbYes.
-                If Selected = 6 Then
+                If Selected = vbYes Then
                     System.Diagnostics.Process.Start(Path)
                 End If
             Catch ex As Exception

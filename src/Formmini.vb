@@ -122,8 +122,7 @@ Partial Public Class Formmini
                         yn = MsgBox("请注意！请立即完成以下备忘：" & vbNewLine & shijianC & vbNewLine _
                                & "是否再次设置提醒时间？", MsgBoxStyle.YesNo + MsgBoxStyle.SystemModal)
 
-                        ' 6 is the Yes result of MsgBox.
-                        If yn = 6 Then
+                        If yn = vbYes Then
                             ' From here on, errors anywhere in the rest of this procedure are
                             ' ignored, including for later rows.
                             On Error Resume Next
@@ -498,7 +497,7 @@ Partial Public Class Formmini
                     FormUnFinished.LabelRestTime.Visible = False
                     ' The timer is stopped while the sound plays five times synchronously and a
                     ' modal box waits for the user. This keeps ticks from running the rest logic
-                    ' again before 472 turns it back on.
+                    ' again before it is turned back on below.
                     Timer1.Enabled = False
 
                     FormUnFinished.Close()

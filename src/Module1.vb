@@ -80,7 +80,7 @@ Module Module1
         If riNumber > 0 Then
             Try
                 For ii = 0 To riNumber - 1
-                    riNeirong = Formmini.WorkLogDataSet.Tables("Ri").Rows.Item(ii).Item(0)
+                    riNeirong = Formmini.WorkLogDataSet.Tables("Ri").Rows.Item(ii).Item("NeiRong")
                     zongshumber += 1
                     Dim wro As WorkLogDataSet.worklogRow = Formmini.WorkLogDataSet.worklog.NewRow
                     wro.编号 = zongshumber
