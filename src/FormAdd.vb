@@ -183,12 +183,12 @@ Public Class FormAdd
             Debug.Print("Form_add.Jingji=" & Jingji)
             AutoSave()
             Formmini.GengXin()
-        Catch eee As Exception
-            MsgBox(eee.Message)
+        Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
 
         ' The browse form is refilled only when its caption shows it is in browse mode.
-        If Formseek.Text = "浏览及查找数据" Then FormSeek.WorklogTableAdapter.Fill(FormSeek.WorkLogDataSet.worklog)
+        If FormSeek.Text = "浏览及查找数据" Then FormSeek.WorklogTableAdapter.Fill(FormSeek.WorkLogDataSet.worklog)
 
     End Sub
 

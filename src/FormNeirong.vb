@@ -73,7 +73,7 @@ Public Class FormNeirong
         '单击后，窗体大小到最合适 2006-10-15 新加
         Me.Left = 0
         ' The window fills the screen from its left edge up to FormMini's left edge.
-        Me.Width = FormMini.Left
+        Me.Width = Formmini.Left
         Me.Top = 0
         Me.Height = My.Computer.Screen.Bounds.Height - 30
     End Sub
@@ -86,8 +86,8 @@ Public Class FormNeirong
         Fontsizes = RichTextBox1.Font.Size
         Fontname = RichTextBox1.Font.Name
         Fontsizes = Fontsizes + 1
-        Dim onts As New Font(Fontname, Fontsizes)
-        RichTextBox1.Font = onts
+        Dim biggerFont As New Font(Fontname, Fontsizes)
+        RichTextBox1.Font = biggerFont
     End Sub
 
     Private Sub FontSizeJian_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FontSizeJian.Click
@@ -98,8 +98,8 @@ Public Class FormNeirong
         Fontsize = Fontsize - 1
         ' Stops at sizes below 1, because a font needs a size above zero.
         If Fontsize < 1 Then Exit Sub
-        Dim ont As New Font(Fontname, Fontsize)
-        RichTextBox1.Font = ont
+        Dim smallerFont As New Font(Fontname, Fontsize)
+        RichTextBox1.Font = smallerFont
     End Sub
 
     Private Sub ToolStripSplitButton1_ButtonClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripSplitButton1.ButtonClick

@@ -6,11 +6,11 @@ Public Class FormPathAT
         ' A failing step, such as creating a table that already exists, is skipped and the rest
         ' still run.
         On Error Resume Next
-        Dim strconn, xuhaoC, sql1C, sql2C As String
+        Dim strconn, sql1C, sql2C As String
         ' The database file must sit beside the executable.
         strconn = Application.StartupPath & "\worklog.mdb"
-        Dim jjj23421 As OleDbConnection = New Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & strconn)
-        jjj23421.Open()
+        Dim cnn As OleDbConnection = New Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & strconn)
+        cnn.Open()
         ' Without the database nothing can be upgraded, so a failed open is reported and ends here.
         If Err.Number <> 0 Then
             MsgBox(Err.Description)
@@ -21,12 +21,12 @@ Public Class FormPathAT
         sql1C = "CREATE TABLE ri(xuhao text(5),neirong text)"
         sql2C = "CREATE TABLE xingqi(xuhao text(5),xingqi text(2),neirong text)"
 
-        Dim cmd1C As New OleDbCommand(sql1C, jjj23421)
+        Dim cmd1C As New OleDbCommand(sql1C, cnn)
         cmd1C.ExecuteNonQuery()
 
-        Dim cmd2C As New OleDbCommand(sql2C, jjj23421)
+        Dim cmd2C As New OleDbCommand(sql2C, cnn)
         cmd2C.ExecuteNonQuery()
-        jjj23421.Close()
+        cnn.Close()
 
         MsgBox("升级成功！")
 

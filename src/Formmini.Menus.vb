@@ -158,7 +158,7 @@ Partial Public Class Formmini
     End Sub
 
     Private Sub ToolStripMenuItemShi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItemShi.Click
-        Dim zhuangqianjinti As Single = My.Application.Info.WorkingSet
+        Dim workingSetBefore As Single = My.Application.Info.WorkingSet
         ' Minimising and then restoring lets Windows trim the working set before it is measured
         ' again.
         Me.WindowState = FormWindowState.Minimized
@@ -166,7 +166,7 @@ Partial Public Class Formmini
         ' The difference is in bytes, divided down to megabytes and floored. For example, 52.7 MB
         ' before and 30.1 MB after gives 22. If the working set grew instead, the result is
         ' negative.
-        Dim shifangneicun As Single = Int((zhuangqianjinti - My.Application.Info.WorkingSet) / 1024 / 1024)
+        Dim shifangneicun As Single = Int((workingSetBefore - My.Application.Info.WorkingSet) / 1024 / 1024)
         MsgBox("已释放本程序所占内存：" & Str(shifangneicun) & "M,在Windows7系统中将自动释放！", MsgBoxStyle.Information)
 
     End Sub
@@ -181,7 +181,7 @@ Partial Public Class Formmini
         Me.Hide()
     End Sub
 
-    Private Sub NotifyIcon1_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles RenwuLan.MouseDoubleClick
+    Private Sub RenwuLan_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles RenwuLan.MouseDoubleClick
         Me.Show()
         ' Going through Minimized and then Normal brings the form back in Normal state even if it
         ' was hidden while minimised.
@@ -436,9 +436,9 @@ Partial Public Class Formmini
                     .ButtonRetime.Visible = False
                 End With
                 Dim savepath As String = SaveFileDialog.FileName
-                ' The file at ProgrameDir is copied to savepath and replaces any existing file of
+                ' The file at DatabaseFile is copied to savepath and replaces any existing file of
                 ' that name. A failed copy is no backup: it is reported, and nothing more is done.
-                If Not CopyDatabase(ProgrameDir, savepath) Then Exit Sub
+                If Not CopyDatabase(DatabaseFile, savepath) Then Exit Sub
                 ' The companion files riadd, xingqiadd and yueadd always sit beside the backup
                 ' under fixed names, so one folder holds only one set. Any older set there is
                 ' removed first. A backup in the program folder itself leaves the live ones as they are.
@@ -499,7 +499,7 @@ Partial Public Class Formmini
                 ' The chosen file overwrites the live database. The dialog also allows all files,
                 ' so whatever file is picked is copied over it. A failed copy restores nothing and
                 ' says so.
-                If Not CopyDatabase(savepath, ProgrameDir) Then Exit Sub
+                If Not CopyDatabase(savepath, DatabaseFile) Then Exit Sub
                 Dim partpath As String = My.Computer.FileSystem.GetParentPath(savepath)
                 ' A backup in the program folder itself has the live companion files beside it,
                 ' which stay as they are.

@@ -84,7 +84,7 @@ Partial Public Class Formmini
         Dim A As String
         Dim yn As String
         Dim tixing As String
-        Dim shijianC As String
+        Dim neirong As String
 
         Dim tongbushu As Short
         tongbushu = WorklogDG.Rows.Count
@@ -96,7 +96,7 @@ Partial Public Class Formmini
 
             A = WorklogDG.Rows(i).Cells("DgLastDate").Value.ToString
 
-            shijianC = WorklogDG.Rows(i).Cells("dgneirong").Value.ToString
+            neirong = WorklogDG.Rows(i).Cells("dgneirong").Value.ToString
 
             If Not A = "" Then
                 LastDate = CDate("#" & A & "#")
@@ -119,7 +119,7 @@ Partial Public Class Formmini
                     If LastTime = NowT Then
 
 
-                        yn = MsgBox("请注意！请立即完成以下备忘：" & vbNewLine & shijianC & vbNewLine _
+                        yn = MsgBox("请注意！请立即完成以下备忘：" & vbNewLine & neirong & vbNewLine _
                                & "是否再次设置提醒时间？", MsgBoxStyle.YesNo + MsgBoxStyle.SystemModal)
 
                         If yn = vbYes Then
@@ -202,8 +202,8 @@ Partial Public Class Formmini
     Sub AutoAdd()
         Me.WorklogTableAdapter.Fill(Me.WorkLogDataSet.worklog)
         ' The recurring add routines run only when autoadd.txt exists next to the program.
-        Dim dir As String = Application.StartupPath & "\" & "autoadd.txt"
-        If My.Computer.FileSystem.FileExists(dir) Then
+        Dim autoAddFile As String = Application.StartupPath & "\" & "autoadd.txt"
+        If My.Computer.FileSystem.FileExists(autoAddFile) Then
             AutoAddRi()
             AutoAddXingQi()
             AutoAddYue()
@@ -543,21 +543,21 @@ Partial Public Class Formmini
             End If
         End If
 
-        Dim f_Buttom As Font
-        Dim f_Gril As Font
+        Dim centredFont As Font
+        Dim dockedFont As Font
 
         If My.Settings.FrmCenter Then
 
-            f_Buttom = New Font("宋体", 12)
-            WorklogDG.Font = f_Buttom
+            centredFont = New Font("宋体", 12)
+            WorklogDG.Font = centredFont
             My.Settings.MyAutoHang = False
             My.Settings.Save()
 
 
         Else
 
-            f_Gril = New Font("宋体", 9)
-            WorklogDG.Font = f_Gril
+            dockedFont = New Font("宋体", 9)
+            WorklogDG.Font = dockedFont
             My.Settings.MyAutoHang = False
             My.Settings.Save()
             Me.Top = 20

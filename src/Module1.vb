@@ -12,7 +12,7 @@ Module Module1
     Public RunDate As Date                  '每次启动日期
     Public AllContent As String                 '所有内容（将被发送到剪切板上，以便打印，HTML格式）
     Public NoFinishedContent As String          '未完成而遗留的内容--（将被自动添加到明日任务）
-    Public ProgrameDir As String = Application.StartupPath + "\worklog.mdb"
+    Public DatabaseFile As String = Application.StartupPath + "\worklog.mdb"
     Public AddressPath As String = Application.StartupPath + "/address.ccj"  '通讯录地址
     Public Sub MouseInside()
     End Sub
@@ -129,7 +129,7 @@ Module Module1
     Public Sub AutoAddXingQi()
         Formmini.WorklogTableAdapter.Fill(Formmini.WorkLogDataSet.worklog)
         Dim xingqiNumber As Short          '星期事项数量
-        Dim ssss As Integer = 0
+        Dim addedCount As Integer = 0
         Dim zongshumber As Short       '数据源中总数量
         Dim xingqiNeirong, xingqiText As String     '星期事项文本
         Dim xingqi As Integer
@@ -183,17 +183,17 @@ Module Module1
                         Formmini.WorkLogDataSet.Tables("worklog").Rows.Add(wro)
                         Formmini.WorklogTableAdapter.Update(Formmini.WorkLogDataSet)
                         Formmini.WorklogTableAdapter.Fill(Formmini.WorkLogDataSet.worklog)
-                        ssss = ssss + 1
+                        addedCount = addedCount + 1
                     Catch ex As Exception
                         MsgBox(ex.Message)
                     End Try
                 End If
             Next
-            ' This is written even if no row matched today or some rows failed. ssss counts only
+            ' This is written even if no row matched today or some rows failed. addedCount counts only
             ' rows that were saved.
             My.Computer.FileSystem.WriteAllText(path, mark, False)
             Formmini.WorklogTableAdapter.Fill(Formmini.WorkLogDataSet.worklog)
-            MsgBox("已自动添加每周备忘内容" & ssss & "条")
+            MsgBox("已自动添加每周备忘内容" & addedCount & "条")
         Else
         End If
     End Sub
@@ -202,7 +202,7 @@ Module Module1
         Formmini.WorklogTableAdapter.Fill(Formmini.WorkLogDataSet.worklog)
         Dim yueNumber As Short          '每月事项数量
         Dim yue As Integer
-        Dim ssss As Integer = 0
+        Dim addedCount As Integer = 0
         Dim zongshumber As Short       '数据源中总数量
         Dim yueNeirong As String     '每月事项文本
         yueNeirong = ""
@@ -252,7 +252,7 @@ Module Module1
                         Formmini.WorkLogDataSet.worklog.AddworklogRow(wro)
                         Formmini.WorklogTableAdapter.Update(Formmini.WorkLogDataSet)
                         Formmini.WorklogTableAdapter.Fill(Formmini.WorkLogDataSet.worklog)
-                        ssss = ssss + 1
+                        addedCount = addedCount + 1
                     End If
 
                 Next
