@@ -37,7 +37,7 @@ Public Class FormAdd
 
     Public Sub LastDateCheck()
         ' The navigator position box is 1-based, so 1 is subtracted to get the row index.
-        Dim rowIndex As Integer = CInt(Val(TextBoxPosition.Text) - 1)
+        Dim rowIndex As Integer = Val(TextBoxPosition.Text) - 1
         On Error Resume Next
         Dim DateLast = WorkLogDataSet.worklog.Rows(rowIndex).Item("备注2").ToString
         If DateLast = "" Then Exit Sub
@@ -339,9 +339,8 @@ Public Class FormAdd
     End Sub
 
     Private Sub Read_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Read.Click
-        Dim neirong = TextBoxNR.Text
         FormNeirong.Text = "序号为" & 编号TextBox.Text & "的具体内容"
-        FormNeirong.RichTextBox1.Text = neirong
+        FormNeirong.RichTextBox1.Text = TextBoxNR.Text
         FormNeirong.StartPosition = FormStartPosition.CenterParent
         FormNeirong.Show()
         FormNeirong.ButtonSave.Enabled = False

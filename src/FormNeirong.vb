@@ -120,12 +120,10 @@ Public Class FormNeirong
     Private Sub ButtonSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSave.Click
         Try
             '========复制到主列表=====
-            Dim rts As String
-            rts = RichTextBox1.Text
 
             ' Writes into column 1 of the row currently selected in FormSeek. If that grid has no
             ' current row, this throws and the Catch below shows the message.
-            FormSeek.WorklogDataGridView.CurrentRow.Cells(1).Value = rts
+            FormSeek.WorklogDataGridView.CurrentRow.Cells(1).Value = RichTextBox1.Text
             '======保存到数据库===========================================================================
             FormSeek.Validate()
             ' The grid edit has to be committed to the binding source before Update. Otherwise the

@@ -17,8 +17,6 @@ Public Class FormSeek
     End Sub
 
     Private Sub WorklogBindingNavigatorSaveItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WorklogBindingNavigatorSaveItem.Click
-        Dim BG As Integer
-        BG = WorklogBindingSource.Count
         ' Deleting any row but the top one leaves a gap in 编号, so the numbers are rebuilt before
         ' saving. After both passes the rows read c down to 1 from the top. For example, with c =
         ' 3, the first pass writes 2,1,0 and the second writes 3,2,1.
@@ -64,10 +62,8 @@ Public Class FormSeek
         Me.Icon = My.Resources.MianOK
         Me.Show()
         Me.Text = "降序排列中"
-        Dim column As New DataGridViewColumn
-        column = Me.WorklogDataGridView.Columns.Item(0)
         ' Highest 编号 first. The renumbering routines rely on this order.
-        Me.WorklogDataGridView.Sort(column, System.ComponentModel.ListSortDirection.Descending)
+        Me.WorklogDataGridView.Sort(Me.WorklogDataGridView.Columns.Item(0), System.ComponentModel.ListSortDirection.Descending)
         Me.Text = "浏览及查找数据"
         ' The navigator's built-in new-row button is hidden. Adding goes through FormAdd instead.
         Add.Image = AddNew.Image
@@ -114,11 +110,9 @@ Public Class FormSeek
 
     Private Sub Current_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Current.Click
         If WorklogDataGridView.CurrentRow Is Nothing Then Exit Sub
-        Dim a As String
         ' Cell 1 is 工作内容 and cell 0 is 编号, which follows the column order set in the designer.
-        a = WorklogDataGridView.CurrentRow.Cells(1).Value
         FormNeirong.Text = "序号为" & WorklogDataGridView.CurrentRow.Cells(0).Value & "的具体内容"
-        FormNeirong.RichTextBox1.Text = a
+        FormNeirong.RichTextBox1.Text = WorklogDataGridView.CurrentRow.Cells(1).Value
         FormNeirong.StartPosition = FormStartPosition.CenterParent
         FormNeirong.Show()
         Me.Hide()
@@ -148,9 +142,7 @@ Public Class FormSeek
     End Sub
 
     Public Sub XuhaoSort()
-        Dim column As New DataGridViewColumn
-        column = Me.WorklogDataGridView.Columns.Item(0)
-        Me.WorklogDataGridView.Sort(column, System.ComponentModel.ListSortDirection.Descending)
+        Me.WorklogDataGridView.Sort(Me.WorklogDataGridView.Columns.Item(0), System.ComponentModel.ListSortDirection.Descending)
         Dim a As Short
         Dim c As Integer
         c = WorklogBindingSource.Count
@@ -170,9 +162,7 @@ Public Class FormSeek
     End Sub
 
     Public Sub XuhaoSort0()
-        Dim column As New DataGridViewColumn
-        column = Me.WorklogDataGridView.Columns.Item(0)
-        Me.WorklogDataGridView.Sort(column, System.ComponentModel.ListSortDirection.Descending)
+        Me.WorklogDataGridView.Sort(Me.WorklogDataGridView.Columns.Item(0), System.ComponentModel.ListSortDirection.Descending)
         Dim a As Short
         Dim c As Integer
         c = WorklogBindingSource.Count
@@ -193,9 +183,7 @@ Public Class FormSeek
     End Sub
 
     Public Sub XuhaoSort1()
-        Dim column As New DataGridViewColumn
-        column = Me.WorklogDataGridView.Columns.Item(0)
-        Me.WorklogDataGridView.Sort(column, System.ComponentModel.ListSortDirection.Descending)
+        Me.WorklogDataGridView.Sort(Me.WorklogDataGridView.Columns.Item(0), System.ComponentModel.ListSortDirection.Descending)
         Dim a As Short
         Dim c As Integer
         c = WorklogBindingSource.Count

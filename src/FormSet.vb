@@ -25,7 +25,6 @@ Public Class FormSet
     Private Sub FormSet_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim t, f, av, newname As String
         Dim i As Int16
-        Dim readdate As String
         Dim ex As Exception
         Me.Icon = My.Resources.MianOK
         '自动备份
@@ -41,11 +40,10 @@ Public Class FormSet
             My.Computer.FileSystem.WriteAllText(newname, 45, False)
         End If
         t = My.Computer.FileSystem.ReadAllText(newname)
-        readdate = t
         ' The text is compared as a number, so file text that is not numeric raises an error here.
         ' Any value other than 45 or 60 selects 90, and checking M90 then rewrites the file, so a
         ' stored 30 becomes 90.
-        Select Case readdate
+        Select Case t
             Case 45
                 M45.Checked = True
                 M60.Checked = False

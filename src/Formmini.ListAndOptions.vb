@@ -266,7 +266,7 @@ Partial Public Class Formmini
     End Sub
 
     Private Sub ToolStripMenuUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuUpdate.Click
-        Dim ck As Boolean = CheckNew()
+        CheckNew()
     End Sub
 
 End Class
