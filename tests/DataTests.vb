@@ -1,4 +1,4 @@
-''' <summary>J10-J20: recurring memos, their automatic adding, table upgrades, export, backup and restore.</summary>
+''' <summary>Recurring memos, their automatic adding, table upgrades, export, backup and restore.</summary>
 Public Class DataTests
 
     Private Function Column(ByVal text As String) As List(Of String)
@@ -12,7 +12,7 @@ Public Class DataTests
     End Property
 
     <Fact>
-    Public Sub J10_DailyItemsAreAddedEditedDeletedAndSaved()
+    Public Sub DailyItemsAreAddedEditedDeletedAndSaved()
         FreshProgram()
         Sql("INSERT INTO Ri VALUES ('晨会', 1), ('日报', 2)")
         Ui(Sub()
@@ -36,7 +36,7 @@ Public Class DataTests
     End Sub
 
     <Fact>
-    Public Sub J11_WeeklyItemsAreAddedAndDeletedWithRenumbering()
+    Public Sub WeeklyItemsAreAddedAndDeletedWithRenumbering()
         FreshProgram()
         Ui(Sub()
                Forms.Formmini.Show()
@@ -62,7 +62,7 @@ Public Class DataTests
     End Sub
 
     <Fact>
-    Public Sub J12_MonthlyItemsAreAddedEditedAndSaved()
+    Public Sub MonthlyItemsAreAddedEditedAndSaved()
         FreshProgram()
         Sql("INSERT INTO yue VALUES ('15', '交房租', 1)")
         Ui(Sub()
@@ -91,7 +91,7 @@ Public Class DataTests
     End Sub
 
     <Fact>
-    Public Sub J13_AutoAddMakesTodaysMemosOnceADay()
+    Public Sub AutoAddMakesTodaysMemosOnceADay()
         FreshProgram()
         Dim today As Date = Now
         Dim other As Integer = (today.DayOfWeek + 1) Mod 7
@@ -119,7 +119,7 @@ Public Class DataTests
     End Sub
 
     <Fact>
-    Public Sub J14_MissingTablesOpenTheUpgradeThatCreatesThem()
+    Public Sub MissingTablesOpenTheUpgradeThatCreatesThem()
         FreshProgram()
         Dim program = 桌面备忘录.My.MyProject.Application ' the start joins the framework's error handling
         Sql("DROP TABLE Ri; DROP TABLE xingqi")
@@ -150,7 +150,7 @@ Public Class DataTests
     End Sub
 
     <Fact>
-    Public Sub J15_AnOldWorklogTableIsUpgradedAndLoads()
+    Public Sub AnOldWorklogTableIsUpgradedAndLoads()
         FreshProgram()
         Sql("DROP TABLE worklog; CREATE TABLE worklog (工作内容 text, 编号 int NOT NULL, 时间 varchar(50) NOT NULL PRIMARY KEY, 完成状态 varchar(50), 备注 text)")
         Sql("INSERT INTO worklog VALUES ('旧备忘', 1, '2020-01-01', '否', '')")
@@ -164,7 +164,7 @@ Public Class DataTests
     End Sub
 
     <Fact>
-    Public Sub J16_ExportTextWritesEveryMemo()
+    Public Sub ExportTextWritesEveryMemo()
         FreshProgram()
         AddMemo(1, "甲", "否")
         AddMemo(2, "乙", "是")
@@ -187,7 +187,7 @@ Public Class DataTests
     End Sub
 
     <Fact>
-    Public Sub J17_ExportExcelWritesAWorklogSheet()
+    Public Sub ExportExcelWritesAWorklogSheet()
         FreshProgram()
         AddMemo(1, "甲", "否")
         AddMemo(2, "乙", "是")
@@ -206,7 +206,7 @@ Public Class DataTests
     End Sub
 
     <Fact>
-    Public Sub J18_J19_BackupCopiesTheDatabaseAndRestoreBringsItBack()
+    Public Sub BackupCopiesTheDatabaseAndRestoreBringsItBack()
         FreshProgram()
         AddMemo(1, "备份前", "否")
         Sql("INSERT INTO Ri VALUES ('每日事', 1)")
@@ -255,7 +255,7 @@ Public Class DataTests
     End Sub
 
     <Fact>
-    Public Sub J20_AnEmptyBackupPathTurnsTheAutomaticBackupOff()
+    Public Sub AnEmptyBackupPathTurnsTheAutomaticBackupOff()
         FreshProgram()
         AddMemo(1, "甲", "否")
         Settings.PathAutoSave = ""

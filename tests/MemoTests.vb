@@ -1,8 +1,8 @@
-''' <summary>J1-J9: the start, and the memos in the main window, FormAdd, FormSeek and FormNeirong.</summary>
+''' <summary>The start, and the memos in the main window, FormAdd, FormSeek and FormNeirong.</summary>
 Public Class MemoTests
 
     <Fact>
-    Public Sub J1_StartListsOnlyUnfinishedMemosAndSetsTheBackupPathOnTheFirstRun()
+    Public Sub StartListsOnlyUnfinishedMemosAndSetsTheBackupPathOnTheFirstRun()
         FreshProgram(firstRun:=True)
         AddMemo(1, "未完成的备忘", "否")
         AddMemo(2, "已完成的备忘", "是")
@@ -26,7 +26,7 @@ Public Class MemoTests
     End Sub
 
     <Fact>
-    Public Sub J2_AddButtonOpensANewMemoAndSavingStoresIt()
+    Public Sub AddButtonOpensANewMemoAndSavingStoresIt()
         FreshProgram()
         AddMemo(1, "第一条", "否")
         AddMemo(2, "第二条", "是")
@@ -66,7 +66,7 @@ Public Class MemoTests
     End Function
 
     <Fact>
-    Public Sub J3_EditButtonOpensTheSelectedMemoAndDeleteThenSaveRenumbers()
+    Public Sub EditButtonOpensTheSelectedMemoAndDeleteThenSaveRenumbers()
         StartWithThreeMemos()
         Ui(Sub()
                SelectMainRow(1)
@@ -96,7 +96,7 @@ Public Class MemoTests
     End Sub
 
     <Fact>
-    Public Sub J3_DeletingAFoundMemoRenumbersTheWholeList()
+    Public Sub DeletingAFoundMemoRenumbersTheWholeList()
         StartWithThreeMemos()
         AddMemo(4, "三二", "否")
         Ui(Sub()
@@ -113,7 +113,7 @@ Public Class MemoTests
     End Sub
 
     <Fact>
-    Public Sub J3_SearchFindsByContentAndClosingWithUnsavedTextAsks()
+    Public Sub SearchFindsByContentAndClosingWithUnsavedTextAsks()
         StartWithThreeMemos()
         Ui(Sub()
                Forms.Formmini.ButtonAdd.PerformClick()
@@ -140,7 +140,7 @@ Public Class MemoTests
     End Sub
 
     <Fact>
-    Public Sub J4_FinishedStateStampsTheTimeAndTheDeadlineFillsTheNote()
+    Public Sub FinishedStateStampsTheTimeAndTheDeadlineFillsTheNote()
         StartWithThreeMemos()
         Ui(Sub()
                SelectMainRow(0)
@@ -175,7 +175,7 @@ Public Class MemoTests
     End Sub
 
     <Fact>
-    Public Sub J5_FinishFromTheListMenuStoresTheStateAndDropsTheMemoFromTheList()
+    Public Sub FinishFromTheListMenuStoresTheStateAndDropsTheMemoFromTheList()
         StartWithThreeMemos()
         Ui(Sub()
                SelectMainRow(1)
@@ -205,7 +205,7 @@ Public Class MemoTests
     End Sub
 
     <Fact>
-    Public Sub J6_UrgentIsSavedAndShownGreenYellow()
+    Public Sub UrgentIsSavedAndShownGreenYellow()
         StartWithThreeMemos()
         Ui(Sub()
                SelectMainRow(2)
@@ -232,7 +232,7 @@ Public Class MemoTests
     End Sub
 
     <Fact>
-    Public Sub J7_FullDisplayIsSavedAndTheListMenuSaveMakesTheBackup()
+    Public Sub FullDisplayIsSavedAndTheListMenuSaveMakesTheBackup()
         FreshProgram()
         AddMemo(1, String.Join(" ", Enumerable.Repeat("一条很长的备忘", 12)), "否")
         AddMemo(2, "二", "否")
@@ -270,7 +270,7 @@ Public Class MemoTests
     End Sub
 
     <Fact>
-    Public Sub J8_BrowseListsEveryMemoDescendingAndDeleteThenSaveRenumbers()
+    Public Sub BrowseListsEveryMemoDescendingAndDeleteThenSaveRenumbers()
         StartWithThreeMemos()
         Sql("UPDATE worklog SET 完成状态 = '是' WHERE 编号 = 3")
         Ui(Sub()
@@ -316,7 +316,7 @@ Public Class MemoTests
     End Sub
 
     <Fact>
-    Public Sub J9_ContentWindowShowsTheMemoAndSavesItsText()
+    Public Sub ContentWindowShowsTheMemoAndSavesItsText()
         StartWithThreeMemos()
         Ui(Sub()
                Forms.Formmini.ButtonBrowse.PerformClick()

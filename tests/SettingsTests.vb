@@ -1,8 +1,8 @@
-''' <summary>J25-J33: settings, help, about, printing and the rest of the main menu.</summary>
+''' <summary>Settings, help, about, printing and the rest of the main menu.</summary>
 Public Class SettingsTests
 
     <Fact>
-    Public Sub J25_SettingsAreStoredAndTheProgramFollowsThem()
+    Public Sub SettingsAreStoredAndTheProgramFollowsThem()
         FreshProgram()
         Ui(Sub()
                Forms.Formmini.Show()
@@ -34,7 +34,7 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
-    Public Sub J26_J27_HelpShowsEachTopicAndAboutShowsTheVersion()
+    Public Sub HelpShowsEachTopicAndAboutShowsTheVersion()
         FreshProgram()
         Ui(Sub()
                Forms.Formmini.Show()
@@ -57,7 +57,7 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
-    Public Sub J28_PrintCurrentPrintsTheMemoText()
+    Public Sub PrintCurrentPrintsTheMemoText()
         FreshProgram()
         AddMemo(1, "打印这条备忘", "否")
         Dim started As Date = Now
@@ -82,7 +82,7 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
-    Public Sub J29_AddressBookOffersTheSettingsOrOpensTheFile()
+    Public Sub AddressBookOffersTheSettingsOrOpensTheFile()
         FreshProgram()
         Ui(Sub()
                Forms.Formmini.Show()
@@ -104,7 +104,7 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
-    Public Sub J30_FreeMemoryReportsTheMegabytes()
+    Public Sub FreeMemoryReportsTheMegabytes()
         FreshProgram()
         Ui(Sub()
                Forms.Formmini.Show()
@@ -114,7 +114,7 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
-    Public Sub J31_CleanJunkRunsClearBatBesideTheProgram()
+    Public Sub CleanJunkRunsClearBatBesideTheProgram()
         FreshProgram()
         Dim junk As String = IO.Path.Combine(Folder, "junk.tmp")
         For Each item In {"清理垃圾ToolStripMenuItem", "ZhuCaidanClear"}
@@ -132,7 +132,7 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
-    Public Sub J32_J33_UpdateAndNetworkDiskHandTheirPagesToTheDesktop()
+    Public Sub UpdateAndNetworkDiskHandTheirPagesToTheDesktop()
         FreshProgram()
         Ui(Sub()
                Forms.Formmini.Show()

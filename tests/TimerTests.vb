@@ -1,4 +1,4 @@
-''' <summary>J21-J24: the rest timer and its controls, the deadline reminder and the window.</summary>
+''' <summary>The rest timer and its controls, the deadline reminder and the window.</summary>
 Public Class TimerTests
 
     Private ReadOnly Property WorkMinutesFile As String
@@ -8,7 +8,7 @@ Public Class TimerTests
     End Property
 
     <Fact>
-    Public Sub J21_RestTimerWarnsThenRestsThenCallsBackToWork()
+    Public Sub RestTimerWarnsThenRestsThenCallsBackToWork()
         FreshProgram()
         AddMemo(1, "未完成", "否")
         Ui(Sub()
@@ -41,7 +41,7 @@ Public Class TimerTests
     End Sub
 
     <Fact>
-    Public Sub J21_ForcedRestLocksTheCheckboxAndTheMenu()
+    Public Sub ForcedRestLocksTheCheckboxAndTheMenu()
         FreshProgram()
         Ui(Sub()
                Dim main = Forms.Formmini
@@ -59,7 +59,7 @@ Public Class TimerTests
     End Sub
 
     <Fact>
-    Public Sub J22_RestMenusPauseResumeRestartRestNowAndSetTheWorkLength()
+    Public Sub RestMenusPauseResumeRestartRestNowAndSetTheWorkLength()
         FreshProgram()
         Ui(Sub()
                Dim main = Forms.Formmini
@@ -94,7 +94,7 @@ Public Class TimerTests
     End Sub
 
     <Fact>
-    Public Sub J23_DeadlineReminderFiresAtItsSecondAndOpensTheMemo()
+    Public Sub DeadlineReminderFiresAtItsSecondAndOpensTheMemo()
         FreshProgram()
         AddMemo(1, "当前的", "否")
         AddMemo(2, "要提醒的", "否")
@@ -114,7 +114,7 @@ Public Class TimerTests
     End Sub
 
     <Fact>
-    Public Sub J24_PositionHideAndTopAreSavedAndTheTrayBringsTheWindowBack()
+    Public Sub PositionHideAndTopAreSavedAndTheTrayBringsTheWindowBack()
         FreshProgram()
         Ui(Sub()
                Dim main = Forms.Formmini
