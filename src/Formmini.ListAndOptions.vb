@@ -192,7 +192,7 @@ Partial Public Class Formmini
         ' On failed parsing mxm stays 0. Non-numeric, zero, negative and values over 32767 all go
         ' to the else branch, where the file keeps its old value.
         Int16.TryParse(mxmText, mxm)
-        If Val(mxm) > 0 Then
+        If mxm > 0 Then
             My.Computer.FileSystem.WriteAllText(pX, mxm, False)
             M45.Checked = False
             M60.Checked = False
