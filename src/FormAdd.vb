@@ -192,7 +192,7 @@ Public Class FormAdd
 
     End Sub
 
-    Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OldAdd.Click
+    Private Sub OldAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OldAdd.Click
         JiaNeirong()
     End Sub
 
@@ -268,7 +268,7 @@ Public Class FormAdd
         End If
     End Sub
 
-    Private Sub CaiDanPast_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CaiDanPaste.Click
+    Private Sub CaiDanPaste_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CaiDanPaste.Click
         TextBoxNR.Paste()
     End Sub
 
@@ -334,7 +334,7 @@ Public Class FormAdd
 
     End Sub
 
-    Private Sub ToolStripButton1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButtonAll.Click
+    Private Sub ToolStripButtonAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButtonAll.Click
         WorklogTableAdapter.Fill(WorkLogDataSet.worklog)
     End Sub
 
@@ -362,10 +362,10 @@ Public Class FormAdd
 
     End Sub
 
-    Private Sub BindingNavigatorPositionItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxPosition.Click
+    Private Sub TextBoxPosition_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxPosition.Click
 
     End Sub
-    Private Sub BindingNavigatorPositionItem_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBoxPosition.TextChanged
+    Private Sub TextBoxPosition_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBoxPosition.TextChanged
       
     End Sub
     Private Sub TextBoxDatelastCheck_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)

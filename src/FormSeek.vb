@@ -132,7 +132,7 @@ Public Class FormSeek
         ShanChu = False
     End Sub
 
-    Private Sub BindingNavigatorDeleteItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Del.Click
+    Private Sub Del_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Del.Click
         ' Under the descending sort the top row holds the highest number, so removing it leaves
         ' the remaining numbers contiguous and no renumbering is flagged.
         If Not WorklogBindingSource.Position = 0 Then
@@ -207,7 +207,7 @@ Public Class FormSeek
         XuhaoSort1()
     End Sub
 
-    Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddNew.Click
+    Private Sub AddNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddNew.Click
 
     End Sub
 

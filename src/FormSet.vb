@@ -187,7 +187,7 @@ Public Class FormSet
         My.Settings.Save()
     End Sub
 
-    Private Sub TabPage3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabPageAuto.Click
+    Private Sub TabPageAuto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabPageAuto.Click
     End Sub
 
     Private Sub ButtonOutExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOutExit.Click
@@ -398,7 +398,7 @@ Public Class FormSet
     ''' Runs on clearing as well as checking, so each switch between the two modes runs both
     ''' handlers and saves DuoHang twice.
     ''' </summary>
-    Private Sub RadioButton3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonAll.CheckedChanged
+    Private Sub RadioButtonAll_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonAll.CheckedChanged
         Formmini.WorklogDG.Columns("dgneirong").DefaultCellStyle.WrapMode = DataGridViewTriState.True
         Formmini.WorklogDG.AutoResizeRows()
 

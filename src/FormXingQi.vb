@@ -181,7 +181,7 @@ Public Class FormXingQi
         XingqiBindingSource.MovePrevious()
     End Sub
 
-    Private Sub Label1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LabelTiShi.Click
+    Private Sub LabelTiShi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LabelTiShi.Click
 
     End Sub
 

@@ -309,7 +309,7 @@ Partial Public Class Formmini
 
     End Sub
 
-    Private Sub Menu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonMenu.Click
+    Private Sub ButtonMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonMenu.Click
         RightForm.Show()
         RightForm.Top = Me.Height + 10
         RightForm.Left = Me.Left - 20
@@ -340,7 +340,7 @@ Partial Public Class Formmini
 
     End Sub
 
-    Private Sub ToolStripMenuItem13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CaiDanData.Click
+    Private Sub CaiDanData_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CaiDanData.Click
 
     End Sub
 
