@@ -59,8 +59,7 @@ Public Class FormAdd
     Public FromeAdd As Boolean
     Private Sub FormAdd_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Dim msg As String
-        ' Content is the text captured at load or at the last save. No cancels the
-        ' close.
+        ' Content is the text captured at load or at the last save. No cancels the close.
         If TextBoxNR.Text <> Content Then
             msg = MsgBox("即将关闭已打开的修改窗口，数据未保存，确定关闭吗？", MsgBoxStyle.YesNo)
             If msg = vbNo Then e.Cancel = True
